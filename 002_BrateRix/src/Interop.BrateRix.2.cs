@@ -8,7 +8,7 @@ namespace BrateRix
     [global::System.Runtime.InteropServices.ComImport()]
     [global::System.Runtime.InteropServices.Guid("DEE0AC9E-9B5A-475E-8B4E-1D59A9F0AFCB")]
     [global::System.Runtime.InteropServices.TypeLibType(((global::System.Int16)4176))]
-    public interface IBrateRix__0102 : BrateRix.IBrateRix
+    public interface IBrateRix__0102 : global::BrateRix.IBrateRix
     {
         /// <summary>
         /// DispId -552 is the standard DISPID_ABOUTBOX used by ActiveX controls, so hosts can find
@@ -24,7 +24,7 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(21)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError Zip();
+        global::BrateRix.bzError Zip();
         
         /// <summary>
         /// The getter and setter both repeat the property's DispId 2. A property's DispId is shared
@@ -63,7 +63,7 @@ namespace BrateRix
         
         [global::System.Runtime.InteropServices.DispIdAttribute(22)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError Unzip();
+        global::BrateRix.bzError Unzip();
         
         [global::System.Runtime.InteropServices.DispIdAttribute(4)]
         string DestinationFolder
@@ -84,7 +84,7 @@ namespace BrateRix
         /// of assigning a new list.
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(6)]
-        BrateRix.BrateRixList FilesToProcess
+        global::BrateRix.BrateRixList FilesToProcess
         {
             // Returned as a COM interface pointer, so the managed wrapper refers to the
             // component's own list rather than a copy.
@@ -95,7 +95,7 @@ namespace BrateRix
         }
         
         [global::System.Runtime.InteropServices.DispIdAttribute(7)]
-        BrateRix.BrateRixList FilesToExclude
+        global::BrateRix.BrateRixList FilesToExclude
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(7)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -105,7 +105,7 @@ namespace BrateRix
         
         [global::System.Runtime.InteropServices.DispIdAttribute(20)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError List();
+        global::BrateRix.bzError List();
         
         /// <summary>
         /// A 16-bit short maps to the COM I2 type. Widening it to int would change the marshalled
@@ -131,19 +131,19 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(23)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError TestZip([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.OptionalAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct)] object bCheckCompressedData);
+        global::BrateRix.bzError TestZip([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.OptionalAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct)] object bCheckCompressedData);
         
         [global::System.Runtime.InteropServices.DispIdAttribute(24)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError Delete();
+        global::BrateRix.bzError Delete();
         
         [global::System.Runtime.InteropServices.DispIdAttribute(25)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError Move();
+        global::BrateRix.bzError Move();
         
         [global::System.Runtime.InteropServices.DispIdAttribute(26)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError RepairZip();
+        global::BrateRix.bzError RepairZip();
         
         /// <summary>
         /// sComment is passed by reference with both In and Out. The native side may free the
@@ -152,14 +152,14 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(27)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError GetZipComment([global::System.Runtime.InteropServices.InAttribute(), global::System.Runtime.InteropServices.OutAttribute(), global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sComment);
+        global::BrateRix.bzError GetZipComment([global::System.Runtime.InteropServices.InAttribute(), global::System.Runtime.InteropServices.OutAttribute(), global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sComment);
         
         /// <summary>
         /// Only an input BSTR is passed here, so the component cannot change the caller's string.
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(28)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError SetZipComment([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string sComment);
+        global::BrateRix.bzError SetZipComment([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string sComment);
         
         [global::System.Runtime.InteropServices.DispIdAttribute(30)]
         string SfxDefaultDestinationFolder
@@ -224,7 +224,7 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.CompilerServices.IndexerName("SfxMessages")]
         [global::System.Runtime.InteropServices.DispIdAttribute(34)]
-        string this[[global::System.Runtime.InteropServices.InAttribute()] BrateRix.bzSfxMessage bsmIndex]
+        string this[[global::System.Runtime.InteropServices.InAttribute()] global::BrateRix.bzSfxMessage bsmIndex]
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(34)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -243,7 +243,7 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(35)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError Convert([global::System.Runtime.InteropServices.InAttribute()] BrateRix.bzConversionType bctConversion);
+        global::BrateRix.bzError Convert([global::System.Runtime.InteropServices.InAttribute()] global::BrateRix.bzConversionType bctConversion);
         
         [global::System.Runtime.InteropServices.DispIdAttribute(14)]
         bool RecurseSubfolders
@@ -266,7 +266,7 @@ namespace BrateRix
         bool License([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string sLicenseKey);
         
         [global::System.Runtime.InteropServices.DispIdAttribute(16)]
-        BrateRix.bzTimestamps Timestamps
+        global::BrateRix.bzTimestamps Timestamps
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(16)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -320,7 +320,7 @@ namespace BrateRix
         }
         
         [global::System.Runtime.InteropServices.DispIdAttribute(10)]
-        BrateRix.bzEncryptionMethod EncryptionMethod
+        global::BrateRix.bzEncryptionMethod EncryptionMethod
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(10)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -346,7 +346,7 @@ namespace BrateRix
         }
         
         [global::System.Runtime.InteropServices.DispIdAttribute(8)]
-        BrateRix.bzCompressionMethod CompressionMethod
+        global::BrateRix.bzCompressionMethod CompressionMethod
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(8)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -362,7 +362,7 @@ namespace BrateRix
         /// not set it.
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(18)]
-        BrateRix.bzOperation CurrentOperation
+        global::BrateRix.bzOperation CurrentOperation
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(18)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -376,14 +376,14 @@ namespace BrateRix
         [global::System.Runtime.InteropServices.DispIdAttribute(29)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
-        string GetDescription([global::System.Runtime.InteropServices.InAttribute()] BrateRix.bzValueType bvtType, [global::System.Runtime.InteropServices.InAttribute()] int lValue);
+        string GetDescription([global::System.Runtime.InteropServices.InAttribute()] global::BrateRix.bzValueType bvtType, [global::System.Runtime.InteropServices.InAttribute()] int lValue);
         
         /// <summary>
         /// This property is read-only and exposes the component's filter collection as an interface
         /// to be changed in place.
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(13)]
-        BrateRix.BrateRixFilters Filters
+        global::BrateRix.BrateRixFilters Filters
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(13)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -494,10 +494,10 @@ namespace BrateRix
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(42)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        BrateRix.bzError GetZipContents([global::System.Runtime.InteropServices.InAttribute(), global::System.Runtime.InteropServices.OutAttribute(), global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct)] ref object vaZipItems);
+        global::BrateRix.bzError GetZipContents([global::System.Runtime.InteropServices.InAttribute(), global::System.Runtime.InteropServices.OutAttribute(), global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct)] ref object vaZipItems);
         
         [global::System.Runtime.InteropServices.DispIdAttribute(43)]
-        BrateRix.bzUnicodeMode UnicodeMode
+        global::BrateRix.bzUnicodeMode UnicodeMode
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(43)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -538,7 +538,7 @@ namespace BrateRix
         }
         
         [global::System.Runtime.InteropServices.DispIdAttribute(46)]
-        BrateRix.bzSfxGui SfxGui
+        global::BrateRix.bzSfxGui SfxGui
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(46)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
@@ -568,7 +568,7 @@ namespace BrateRix
         }
         
         [global::System.Runtime.InteropServices.DispIdAttribute(48)]
-        BrateRix.bzSfxExistingFileBehavior SfxExistingFileBehavior
+        global::BrateRix.bzSfxExistingFileBehavior SfxExistingFileBehavior
         {
             [global::System.Runtime.InteropServices.DispIdAttribute(48)]
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]

@@ -388,6 +388,25 @@ namespace BrateRix {
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(42)]
         public virtual extern bzError GetZipContents([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Struct)] ref object vaZipItems);
+        
+        public virtual extern event _IBrateRixEvents_ListingFileEventHandler ListingFile;
+        public virtual extern event _IBrateRixEvents_ZippingFileEventHandler ZippingFile;
+        public virtual extern event _IBrateRixEvents_RepairingFileEventHandler RepairingFile;
+        public virtual extern event _IBrateRixEvents_SkippingFileEventHandler SkippingFile;
+        public virtual extern event _IBrateRixEvents_ReplacingFileEventHandler ReplacingFile;
+        public virtual extern event _IBrateRixEvents_RetrievingBufferEventHandler RetrievingBuffer;
+        public virtual extern event _IBrateRixEvents_ReturningBufferEventHandler ReturningBuffer;
+        public virtual extern event _IBrateRixEvents_UnzippingFileEventHandler UnzippingFile;
+        public virtual extern event _IBrateRixEvents_TestingFileEventHandler TestingFile;
+        public virtual extern event _IBrateRixEvents_DeletingFileEventHandler DeletingFile;
+        public virtual extern event _IBrateRixEvents_FileProgressEventHandler FileProgress;
+        public virtual extern event _IBrateRixEvents_ReadingContentsTableEventHandler ReadingContentsTable;
+        public virtual extern event _IBrateRixEvents_WritingContentsTableEventHandler WritingContentsTable;
+        public virtual extern event _IBrateRixEvents_IncorrectPasswordEventHandler IncorrectPassword;
+        public virtual extern event _IBrateRixEvents_ProvideDiskEventHandler ProvideDisk;
+        public virtual extern event _IBrateRixEvents_OperationCompletedEventHandler OperationCompleted;
+        public virtual extern event _IBrateRixEvents_WarningEventHandler Warning;
+        public virtual extern event _IBrateRixEvents_RetrievingMemoryFileEventHandler RetrievingMemoryFile;
     }
     
     /// <summary>

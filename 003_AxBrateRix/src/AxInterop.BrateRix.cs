@@ -11,7 +11,7 @@ namespace AxBrateRix
         /// InvalidActiveXStateException while it is null, for example when called from a
         /// constructor before the form is shown.
         /// </summary>
-        private BrateRix.IBrateRix ocx = null;
+        private BrateRix.IBrateRix__0104 ocx = null;
 
         /// <summary>
         /// Receives COM events from the control and forwards them to the RaiseOn* methods. It is
@@ -1505,7 +1505,7 @@ namespace AxBrateRix
             }
             // get_/set_ pairs stand for an indexed COM property, which C# cannot declare with
             // parameters, so they are exposed as two methods.
-            string _retval = this.ocx.get_SfxMessages(bsmIndex);
+            string _retval = this.ocx[bsmIndex];
             return _retval;
         }
 
@@ -1518,7 +1518,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("set_SfxMessages", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            this.ocx.set_SfxMessages(bsmIndex, pVal);
+            this.ocx[bsmIndex] = pVal;
         }
 
         /// <summary>
@@ -1578,7 +1578,7 @@ namespace AxBrateRix
         {
             try
             {
-                this.ocx = ((BrateRix.IBrateRix)(this.GetOcx()));
+                this.ocx = ((BrateRix.IBrateRix__0104)(this.GetOcx()));
             }
             catch (System.Exception)
             {
