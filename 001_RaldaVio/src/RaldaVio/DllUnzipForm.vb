@@ -77,7 +77,7 @@ Friend Class DllUnzipForm
                 & "SkippingFile: " _
                 & eventArgs.FileName _
                 & " - " _
-                & CStr(BrateRix.GetDescription(bzValueType.bvtSkippingReason, eventArgs.SkippingReason)) _
+                & CStr(EvmeTro.BrateRix.GetDescription(bzValueType.bvtSkippingReason, eventArgs.SkippingReason)) _
                 & vbNewLine
     End Sub
 
@@ -86,7 +86,7 @@ Friend Class DllUnzipForm
                 & "Warning: " _
                 & eventArgs.FileName _
                 & " - " _
-                & CStr(BrateRix.GetDescription(bzValueType.bvtWarning, eventArgs.WarningCode)) _
+                & CStr(EvmeTro.BrateRix.GetDescription(bzValueType.bvtWarning, eventArgs.WarningCode)) _
                 & vbNewLine
     End Sub
 
@@ -170,7 +170,7 @@ Friend Class DllUnzipForm
         ' GetDescription turns the error code into text for the log.
         If ErrorCode <> bzError.berrSuccess Then
             'an error has occured - use the GetDescription function of the control to return descriptive text
-            ResultsTextBox.Text = ResultsTextBox.Text & "Error encountered during operation: " & BrateRix.GetDescription(bzValueType.bvtError, ErrorCode)
+            ResultsTextBox.Text = ResultsTextBox.Text & "Error encountered during operation: " & EvmeTro.BrateRix.GetDescription(bzValueType.bvtError, ErrorCode)
         Else
             ResultsTextBox.Text = ResultsTextBox.Text & "Operation completed successfully!"
         End If

@@ -1,0 +1,29 @@
+Imports System.IO.Compression
+
+''' <summary>Writes the zips the tests work on, with the framework's own ZipArchive.</summary>
+Friend Module TestZips
+
+    Friend ReadOnly EntryTime As New Date(2021, 3, 4, 5, 6, 8)
+
+    ''' <summary>A new empty folder under the system's temporary folder.</summary>
+    Friend Function NewFolder() As String
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), "braterix-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
+        Return Folder
+    End Function
+
+    ''' <summary>A zip of name/text pairs, each entry deflated and dated EntryTime.</summary>
+    Friend Function WriteZip(ByVal ZipPath As String, ParamArray NamesAndTexts() As String) As String
+        Using Archive As New ZipArchive(File.Create(ZipPath), ZipArchiveMode.Create)
+            For i As Integer = 0 To NamesAndTexts.Length - 1 Step 2
+                Dim Entry As ZipArchiveEntry = Archive.CreateEntry(NamesAndTexts(i))
+                Entry.LastWriteTime = New DateTimeOffset(EntryTime)
+                Using Writer As New StreamWriter(Entry.Open())
+                    Writer.Write(NamesAndTexts(i + 1))
+                End Using
+            Next
+        End Using
+        Return ZipPath
+    End Function
+
+End Module

@@ -1,0 +1,15 @@
+// Stand-in for the BrateRix zip component: the operations that come with their own issues.
+using System;
+using BrateRix;
+
+namespace BrateRixStub
+{
+    public partial class ZipComponent
+    {
+        public bzError Zip() { throw new NotSupportedException(); }
+        public bzError Unzip() { throw new NotSupportedException(); }
+        public bzError Delete() { throw new NotSupportedException(); }
+        public bzError RepairZip() { throw new NotSupportedException(); }
+        public bzError Convert(bzConversionType bctConversion) { throw new NotSupportedException(); }
+    }
+}
