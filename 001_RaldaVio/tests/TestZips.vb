@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.IO.Compression
 
 ''' <summary>Writes the zips the tests work on, with the framework's own ZipArchive.</summary>
@@ -23,6 +24,15 @@ Friend Module TestZips
                 End Using
             Next
         End Using
+        Return ZipPath
+    End Function
+
+    ''' <summary>A zip of the files in Folder made by the system's zip with its Options.</summary>
+    Friend Function SystemZip(ByVal ZipPath As String, ByVal Folder As String, ByVal Options As String) As String
+        Dim Info As New ProcessStartInfo("zip", "-q -r " & Options & " """ & ZipPath & """ .")
+        Info.WorkingDirectory = Folder
+        Info.UseShellExecute = False
+        Process.Start(Info).WaitForExit()
         Return ZipPath
     End Function
 

@@ -7,7 +7,6 @@ namespace BrateRixStub
     public partial class ZipComponent
     {
         public bzError Zip() { throw new NotSupportedException(); }
-        public bzError Unzip() { throw new NotSupportedException(); }
         public bzError Delete() { throw new NotSupportedException(); }
         public bzError RepairZip() { throw new NotSupportedException(); }
         public bzError Convert(bzConversionType bctConversion) { throw new NotSupportedException(); }

@@ -29,7 +29,7 @@ namespace BrateRixStub
         public bzCompressionMethod CompressionMethod { get { byte[] aes = AesExtra(); return (bzCompressionMethod)(aes == null ? Method : BitConverter.ToUInt16(aes, 5)); } }
         public bzEncryptionMethod EncryptionMethod { get { return (Flags & 1) == 0 ? bzEncryptionMethod.bemNone : IsAes ? bzEncryptionMethod.bemWinZipAES : bzEncryptionMethod.bemStandard; } }
         public bzFileAttributes Attributes { get { return (bzFileAttributes)(ExternalAttributes & 0x3F); } }
-        public DateTime Modified { get { return Zip.FromDos(DosTime); } }
+        public DateTime Modified { get { return ZipFormat.FromDos(DosTime); } }
         public short CompressionFactor { get { return (short)(Size == 0 || CompressedSize >= Size ? 0 : Math.Round(100.0 - CompressedSize * 100.0 / Size)); } }
 
         /// <summary>The data of the WinZip AES extra field (0x9901), or null.</summary>
@@ -115,7 +115,7 @@ namespace BrateRixStub
                 {
                     tail = new byte[(int)Math.Min(file.Length, 65557)];
                     file.Position = file.Length - tail.Length;
-                    Zip.ReadFully(file, tail);
+                    ZipFormat.ReadFully(file, tail);
                 }
             }
             catch (IOException) { return bzError.berrOpenZipFile; }
@@ -129,7 +129,7 @@ namespace BrateRixStub
             List<string> paths = new List<string>();
             for (int disk = 1; disk <= lastDisk; disk++)
             {
-                string volume = Zip.VolumeName(path, disk);
+                string volume = ZipFormat.VolumeName(path, disk);
                 if (!File.Exists(volume))
                 {
                     string folder = provideDisk(disk, Path.GetFileName(volume));
@@ -155,7 +155,7 @@ namespace BrateRixStub
             if (shift < 0 || cdStart + shift + cdSize > Data.Length) return bzError.berrInvalidZipStructure;
             byte[] cd = new byte[cdSize];
             Data.Position = cdStart + shift;
-            Zip.ReadFully(Data, cd);
+            ZipFormat.ReadFully(Data, cd);
             int at = 0;
             for (int i = 0; i < count; i++)
             {
@@ -175,7 +175,7 @@ namespace BrateRixStub
                 entry.ExternalAttributes = BitConverter.ToUInt32(cd, at + 38);
                 entry.Offset = BitConverter.ToUInt32(cd, at + 42);
                 if (at + 46 + nameLength + extraLength + commentLength > cd.Length || entry.Disk > lastDisk) return bzError.berrInvalidZipStructure;
-                Encoding encoding = Zip.NameEncoding(entry.Flags);
+                Encoding encoding = ZipFormat.NameEncoding(entry.Flags);
                 entry.Name = encoding.GetString(cd, at + 46, nameLength);
                 entry.Extra = new byte[extraLength];
                 Array.Copy(cd, at + 46 + nameLength, entry.Extra, 0, extraLength);
@@ -196,7 +196,7 @@ namespace BrateRixStub
             if (Data.Read(header, 0, 30) != 30 || BitConverter.ToUInt32(header, 0) != 0x04034b50) throw new InvalidDataException();
             Data.Position = entry.LocalHeader + 30 + BitConverter.ToUInt16(header, 26) + BitConverter.ToUInt16(header, 28);
             byte[] raw = new byte[entry.CompressedSize];
-            if (Zip.ReadFully(Data, raw) != raw.Length) throw new EndOfStreamException();
+            if (ZipFormat.ReadFully(Data, raw) != raw.Length) throw new EndOfStreamException();
             return raw;
         }
 
@@ -247,7 +247,7 @@ namespace BrateRixStub
 
         public void Add(ZipEntry entry, byte[] raw)
         {
-            Encoding encoding = Zip.NameEncoding(entry.Flags);
+            Encoding encoding = ZipFormat.NameEncoding(entry.Flags);
             byte[] name = encoding.GetBytes(entry.Name);
             MemoryStream header = new MemoryStream();
             BinaryWriter w = new BinaryWriter(header);
@@ -277,7 +277,7 @@ namespace BrateRixStub
             for (int i = 0; i < written.Count; i++)
             {
                 ZipEntry entry = written[i];
-                Encoding encoding = Zip.NameEncoding(entry.Flags);
+                Encoding encoding = ZipFormat.NameEncoding(entry.Flags);
                 byte[] name = encoding.GetBytes(entry.Name), entryComment = encoding.GetBytes(entry.Comment ?? "");
                 w.Write(0x02014b50u); w.Write(entry.VersionMadeBy); w.Write(entry.VersionNeeded); w.Write(entry.Flags); w.Write(entry.Method);
                 w.Write(entry.DosTime); w.Write(entry.Crc); w.Write((uint)entry.CompressedSize); w.Write((uint)entry.Size);
@@ -304,7 +304,7 @@ namespace BrateRixStub
             {
                 for (int i = 0; i < volumes.Count; i++)
                 {
-                    string target = i == volumes.Count - 1 ? path : Zip.VolumeName(path, i + 1);
+                    string target = i == volumes.Count - 1 ? path : ZipFormat.VolumeName(path, i + 1);
                     if (File.Exists(target)) File.Delete(target);
                     File.Move(volumes[i], target);
                 }
@@ -316,7 +316,7 @@ namespace BrateRixStub
     }
 
     /// <summary>Deflate, CRC-32, DOS times, and the two kinds of zip encryption.</summary>
-    internal static class Zip
+    internal static class ZipFormat
     {
         private static readonly uint[] CrcTable = MakeCrcTable();
         private static readonly RandomNumberGenerator Random = RandomNumberGenerator.Create();

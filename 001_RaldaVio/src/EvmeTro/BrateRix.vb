@@ -22,6 +22,13 @@ Public Class BrateRix
     Public Event ReadingContentsTable(ByVal sender As Object, ByVal e As BrateRix_ReadingContentsTableEventArgs)
     Public Event ProvideDisk(ByVal sender As Object, ByVal e As BrateRix_ProvideDiskEventArgs)
     Public Event OperationCompleted(ByVal sender As Object, ByVal e As BrateRix_OperationCompletedEventArgs)
+    Public Event UnzippingFile(ByVal sender As Object, ByVal e As BrateRix_UnzippingFileEventArgs)
+    Public Event ReplacingFile(ByVal sender As Object, ByVal e As BrateRix_ReplacingFileEventArgs)
+    Public Event IncorrectPassword(ByVal sender As Object, ByVal e As BrateRix_IncorrectPasswordEventArgs)
+    Public Event FileProgress(ByVal sender As Object, ByVal e As BrateRix_FileProgressEventArgs)
+    Public Event SkippingFile(ByVal sender As Object, ByVal e As BrateRix_SkippingFileEventArgs)
+    Public Event Warning(ByVal sender As Object, ByVal e As BrateRix_WarningEventArgs)
+    Public Event ReturningBuffer(ByVal sender As Object, ByVal e As BrateRix_ReturningBufferEventArgs)
 
 #Region "Settings"
     Public Property ZipFileName() As String
@@ -30,6 +37,33 @@ Public Class BrateRix
         End Get
         Set(ByVal Value As String)
             m_Properties.ZipFileName = Value
+        End Set
+    End Property
+
+    Public Property DestinationFolder() As String
+        Get
+            Return m_Properties.DestinationFolder
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.DestinationFolder = Value
+        End Set
+    End Property
+
+    Public Property PreservePaths() As Boolean
+        Get
+            Return m_Properties.PreservePaths
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Properties.PreservePaths = Value
+        End Set
+    End Property
+
+    Public Property Password() As String
+        Get
+            Return m_Properties.Password
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.Password = Value
         End Set
     End Property
 
@@ -72,6 +106,10 @@ Public Class BrateRix
         Return m_Component.List()
     End Function
 
+    Public Function Unzip() As bzError
+        Return m_Component.Unzip()
+    End Function
+
     ''' <summary>
     ''' Shared, so a form can describe a value without an instance; a component is created for
     ''' the lookup.
@@ -100,6 +138,40 @@ Public Class BrateRix
 
     Private Sub m_Component_OperationCompleted(ByVal lTotalFiles As Integer, ByVal lProcessedFiles As Integer, ByVal lSkippedFiles As Integer, ByVal lTotalBytesHigh As Integer, ByVal lTotalBytesLow As Integer, ByVal lProcessedBytesHigh As Integer, ByVal lProcessedBytesLow As Integer, ByVal lSkippedBytesHigh As Integer, ByVal lSkippedBytesLow As Integer, ByVal lOutputBytesHigh As Integer, ByVal lOutputBytesLow As Integer, ByVal nCompressionFactor As Short, ByVal beResult As Global.BrateRix.bzError) Handles m_Component.OperationCompleted
         RaiseEvent OperationCompleted(Me, New BrateRix_OperationCompletedEventArgs(CUInt(lTotalFiles), CUInt(lProcessedFiles), CUInt(lSkippedFiles), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lTotalBytesHigh, lTotalBytesLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lProcessedBytesHigh, lProcessedBytesLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lSkippedBytesHigh, lSkippedBytesLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lOutputBytesHigh, lOutputBytesLow), nCompressionFactor, beResult))
+    End Sub
+    Private Sub m_Component_UnzippingFile(ByVal sFileName As String, ByRef bdmDestinationMedium As Global.BrateRix.bzDataMedium, ByRef sDestinationFileName As String, ByVal sComment As String, ByVal bcmCompressionMethod As Global.BrateRix.bzCompressionMethod, ByVal lUncompressedSizeHigh As Integer, ByVal lUncompressedSizeLow As Integer, ByVal lCompressedSizeHigh As Integer, ByVal lCompressedSizeLow As Integer, ByVal nCompressionFactor As Short, ByVal lCRC32 As Integer, ByRef dtLastModified As Date, ByRef dtLastAccessed As Date, ByRef dtCreated As Date, ByRef bfaAttributes As Global.BrateRix.bzFileAttributes, ByVal bemEncryptionMethod As Global.BrateRix.bzEncryptionMethod, ByRef sPassword As String, ByVal lDiskNumber As Integer, ByRef bSkipFile As Boolean) Handles m_Component.UnzippingFile
+        Dim e As New BrateRix_UnzippingFileEventArgs(sFileName, bdmDestinationMedium)
+        RaiseEvent UnzippingFile(Me, e)
+        bdmDestinationMedium = e.DestinationMedium
+    End Sub
+
+    Private Sub m_Component_ReplacingFile(ByVal sFileName As String, ByVal sComment As String, ByVal lSizeHigh As Integer, ByVal lSizeLow As Integer, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal bfaAttributes As Global.BrateRix.bzFileAttributes, ByVal lOrigSizeHigh As Integer, ByVal lOrigSizeLow As Integer, ByVal dtOrigLastModified As Date, ByVal dtOrigLastAccessed As Date, ByVal dtOrigCreated As Date, ByVal bfaOrigAttributes As Global.BrateRix.bzFileAttributes, ByRef bReplaceFile As Boolean) Handles m_Component.ReplacingFile
+        Dim e As New BrateRix_ReplacingFileEventArgs(sFileName, sComment, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lSizeHigh, lSizeLow), dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lOrigSizeHigh, lOrigSizeLow), dtOrigLastModified, dtOrigLastAccessed, dtOrigCreated, bfaOrigAttributes, bReplaceFile)
+        RaiseEvent ReplacingFile(Me, e)
+        bReplaceFile = e.ReplaceFile
+    End Sub
+
+    Private Sub m_Component_IncorrectPassword(ByVal sFileName As String, ByRef sPassword As String, ByRef bCancel As Boolean) Handles m_Component.IncorrectPassword
+        Dim e As New BrateRix_IncorrectPasswordEventArgs(sFileName, sPassword, bCancel)
+        RaiseEvent IncorrectPassword(Me, e)
+        sPassword = e.Password
+        bCancel = e.Cancel
+    End Sub
+
+    Private Sub m_Component_FileProgress(ByVal sFileName As String, ByVal lFileUncompressedSizeHigh As Integer, ByVal lFileUncompressedSizeLow As Integer, ByVal lFileCompressedSizeHigh As Integer, ByVal lFileCompressedSizeLow As Integer, ByVal lFileProcessedBytesHigh As Integer, ByVal lFileProcessedBytesLow As Integer, ByVal nFilePercentage As Short, ByVal lOperationProcessedBytesHigh As Integer, ByVal lOperationProcessedBytesLow As Integer, ByVal lOperationSkippedBytesHigh As Integer, ByVal lOperationSkippedBytesLow As Integer, ByVal lOperationTotalBytesHigh As Integer, ByVal lOperationTotalBytesLow As Integer, ByVal nOperationPercentage As Short, ByVal lNewProcessedBytes As Integer) Handles m_Component.FileProgress
+        RaiseEvent FileProgress(Me, New BrateRix_FileProgressEventArgs(sFileName, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lFileUncompressedSizeHigh, lFileUncompressedSizeLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lFileCompressedSizeHigh, lFileCompressedSizeLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lFileProcessedBytesHigh, lFileProcessedBytesLow), nFilePercentage, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lOperationProcessedBytesHigh, lOperationProcessedBytesLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lOperationSkippedBytesHigh, lOperationSkippedBytesLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lOperationTotalBytesHigh, lOperationTotalBytesLow), nOperationPercentage, CUInt(lNewProcessedBytes And &HFFFFFFFFL)))
+    End Sub
+
+    Private Sub m_Component_SkippingFile(ByVal sFileName As String, ByVal bdmExternalMedium As Global.BrateRix.bzDataMedium, ByVal sExternalFileName As String, ByVal sComment As String, ByVal bcmCompressionMethod As Global.BrateRix.bzCompressionMethod, ByVal lUncompressedSizeHigh As Integer, ByVal lUncompressedSizeLow As Integer, ByVal lCompressedSizeHigh As Integer, ByVal lCompressedSizeLow As Integer, ByVal nCompressionFactor As Short, ByVal lCRC32 As Integer, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal bfaAttributes As Global.BrateRix.bzFileAttributes, ByVal bemEncryptionMethod As Global.BrateRix.bzEncryptionMethod, ByVal lDiskNumber As Integer, ByVal bsrSkippingReason As Global.BrateRix.bzSkippingReason) Handles m_Component.SkippingFile
+        RaiseEvent SkippingFile(Me, New BrateRix_SkippingFileEventArgs(sFileName, bdmExternalMedium, sExternalFileName, sComment, bcmCompressionMethod, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lUncompressedSizeHigh, lUncompressedSizeLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lCompressedSizeHigh, lCompressedSizeLow), nCompressionFactor, CUInt(lCRC32 And &HFFFFFFFFL), dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, CUInt(lDiskNumber), bsrSkippingReason))
+    End Sub
+
+    Private Sub m_Component_Warning(ByVal sFileName As String, ByVal bwrWarningCode As Global.BrateRix.bzWarning) Handles m_Component.Warning
+        RaiseEvent Warning(Me, New BrateRix_WarningEventArgs(sFileName, bwrWarningCode))
+    End Sub
+
+    Private Sub m_Component_ReturningBuffer(ByVal sFileName As String, ByVal lFilePart As Integer, ByRef vaData As Object, ByVal bEndOfData As Boolean) Handles m_Component.ReturningBuffer
+        RaiseEvent ReturningBuffer(Me, New BrateRix_ReturningBufferEventArgs(sFileName, CUInt(lFilePart), vaData, bEndOfData))
     End Sub
 #End Region
 
@@ -150,6 +222,33 @@ Public Class BrateRixFilters
         End Get
         Set(ByVal Value As ULong)
             RaldaVio.BrateRixModule.ULongToHiIntegerLoInteger(Value, m_Filters.MaxSizeHigh, m_Filters.MaxSize)
+        End Set
+    End Property
+
+    Public Property ExcludeExisting() As Boolean
+        Get
+            Return m_Filters.ExcludeExisting
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Filters.ExcludeExisting = Value
+        End Set
+    End Property
+
+    Public Property ExcludeNotExisting() As Boolean
+        Get
+            Return m_Filters.ExcludeNotExisting
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Filters.ExcludeNotExisting = Value
+        End Set
+    End Property
+
+    Public Property ExcludeOlderDate() As Boolean
+        Get
+            Return m_Filters.ExcludeOlderDate
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Filters.ExcludeOlderDate = Value
         End Set
     End Property
 

@@ -1298,4 +1298,62 @@ Public Class BrateRix_TestingFileEventArgs
 
 End Class
 
+Public Class BrateRix_UnzippingFileEventArgs
+    Inherits EventArgs
+
+    ''' <summary>
+    ''' DestinationMedium starts from the caller's value; a handler sets it to memory to have the
+    ''' entry handed back through ReturningBuffer instead of written to disk.
+    ''' </summary>
+    Public Sub New(ByVal FileName As String, ByVal DestinationMedium As bzDataMedium)
+        m_FileName = FileName
+        m_DestinationMedium = DestinationMedium
+    End Sub
+
+    Private m_FileName As String
+    Public ReadOnly Property FileName() As String
+        Get
+            Return m_FileName
+        End Get
+    End Property
+
+    Private m_DestinationMedium As bzDataMedium
+    Public Property DestinationMedium() As bzDataMedium
+        Get
+            Return m_DestinationMedium
+        End Get
+        Set(ByVal Value As bzDataMedium)
+            m_DestinationMedium = Value
+        End Set
+    End Property
+
+End Class
+
+''' <summary>
+''' Every member is read-only: a warning is only reported.
+''' </summary>
+Public Class BrateRix_WarningEventArgs
+    Inherits EventArgs
+
+    Public Sub New(ByVal FileName As String, ByVal WarningCode As bzWarning)
+        m_FileName = FileName
+        m_WarningCode = WarningCode
+    End Sub
+
+    Private m_FileName As String
+    Public ReadOnly Property FileName() As String
+        Get
+            Return m_FileName
+        End Get
+    End Property
+
+    Private m_WarningCode As bzWarning
+    Public ReadOnly Property WarningCode() As bzWarning
+        Get
+            Return m_WarningCode
+        End Get
+    End Property
+
+End Class
+
 End Namespace

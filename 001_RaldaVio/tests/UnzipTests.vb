@@ -1,0 +1,102 @@
+Namespace RaldaVio
+
+''' <summary>The Unzipping and Unzipping Memory File examples and the rules of unzipping.</summary>
+Public Class UnzipTests
+
+    <Fact>
+    Public Sub UnzipFormUnzipsAnEncryptedZipIntoTheDestination()
+        Dim Source As String = NewFolder()
+        Directory.CreateDirectory(Path.Combine(Source, "sub"))
+        File.WriteAllText(Path.Combine(Source, "sub", "secret.txt"), "top secret")
+        File.WriteAllText(Path.Combine(Source, "plain.txt"), "plain text")
+        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "enc.zip"), Source, "-P pass123")
+        Dim Destination As String = NewFolder()
+        Using Form As New DllUnzipForm
+            Form.Show()
+            Form.ZipFileNameTextBox.Text = ZipPath
+            Form.DestinationFolderTextBox.Text = Destination
+            Form.PasswordTextBox.Text = "pass123"
+            Form.UnzipButton.PerformClick()
+            Assert.EndsWith("Operation completed successfully!", Form.ResultsTextBox.Text)
+            Assert.Contains("UnzippingFile: sub/secret.txt", Form.ResultsTextBox.Text)
+        End Using
+        Assert.Equal("top secret", File.ReadAllText(Path.Combine(Destination, "sub", "secret.txt")))
+        Assert.Equal("plain text", File.ReadAllText(Path.Combine(Destination, "plain.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub UnzipMemFormShowsEachEntrysText()
+        Dim ZipPath As String = WriteZip(Path.Combine(NewFolder(), "mem.zip"), "one.txt", "first text", "two.txt", "second text")
+        Using Form As New DllUnzipMemForm
+            Form.Show()
+            Form.ZipFileNameTextBox.Text = ZipPath
+            Form.FilesToProcessTextBox.Text = "two.txt"
+            Form.UnzipButton.PerformClick()
+            Assert.Equal("two.txt:" & vbNewLine & "second text" & vbNewLine & "Operation completed successfully!", Form.ResultsTextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsAskedAgainUntilItFitsOrIsCancelled()
+        Dim Source As String = NewFolder()
+        File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
+        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "enc.zip"), Source, "-P right")
+        Dim Component As New EvmeTro.BrateRix
+        Dim Answers As New Queue(Of String)({"still wrong", "right"})
+        AddHandler Component.IncorrectPassword, Sub(Sender, e)
+                                                    If Answers.Count = 0 Then e.Cancel = True Else e.Password = Answers.Dequeue()
+                                                End Sub
+        Component.ZipFileName = ZipPath
+        Component.DestinationFolder = NewFolder()
+        Component.Password = "wrong"
+        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Unzip())
+        Assert.Equal("alpha", File.ReadAllText(Path.Combine(Component.DestinationFolder, "a.txt")))
+
+        ' With no answers left the handler cancels, and the entry is skipped for its password.
+        Dim Reasons As New List(Of EvmeTro.bzSkippingReason)
+        AddHandler Component.SkippingFile, Sub(Sender, e) Reasons.Add(e.SkippingReason)
+        Component.DestinationFolder = NewFolder()
+        Assert.Equal(EvmeTro.bzError.berrFilesSkipped, Component.Unzip())
+        Assert.Equal({EvmeTro.bzSkippingReason.bsrIncorrectPassword}, Reasons.ToArray())
+        Assert.False(File.Exists(Path.Combine(Component.DestinationFolder, "a.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub ExistingFileIsKeptUnlessReplacingFileSaysYes()
+        Dim ZipPath As String = WriteZip(Path.Combine(NewFolder(), "r.zip"), "r.txt", "from zip")
+        Dim Destination As String = NewFolder()
+        File.WriteAllText(Path.Combine(Destination, "r.txt"), "on disk")
+        Dim Replace As Boolean = False
+        Dim Component As New EvmeTro.BrateRix
+        AddHandler Component.ReplacingFile, Sub(Sender, e) e.ReplaceFile = Replace
+        Component.ZipFileName = ZipPath
+        Component.DestinationFolder = Destination
+        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Unzip())
+        Assert.Equal("on disk", File.ReadAllText(Path.Combine(Destination, "r.txt")))
+        Replace = True
+        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Unzip())
+        Assert.Equal("from zip", File.ReadAllText(Path.Combine(Destination, "r.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub CorruptEntryIsSkippedForItsCrc()
+        Dim Source As String = NewFolder()
+        File.WriteAllText(Path.Combine(Source, "bad.txt"), "AAAAAAAAAA")
+        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "bad.zip"), Source, "-0")
+        Dim Bytes() As Byte = File.ReadAllBytes(ZipPath)
+        Dim At As Integer = System.Text.Encoding.GetEncoding(28591).GetString(Bytes).IndexOf("AAAAAAAAAA")
+        Bytes(At) = CByte(AscW("B"c))
+        File.WriteAllBytes(ZipPath, Bytes)
+        Dim Reasons As New List(Of EvmeTro.bzSkippingReason)
+        Dim Component As New EvmeTro.BrateRix
+        AddHandler Component.SkippingFile, Sub(Sender, e) Reasons.Add(e.SkippingReason)
+        Component.ZipFileName = ZipPath
+        Component.DestinationFolder = NewFolder()
+        Assert.Equal(EvmeTro.bzError.berrFilesSkipped, Component.Unzip())
+        Assert.Equal({EvmeTro.bzSkippingReason.bsrIncorrectCrc}, Reasons.ToArray())
+        Assert.False(File.Exists(Path.Combine(Component.DestinationFolder, "bad.txt")))
+    End Sub
+
+End Class
+
+End Namespace
