@@ -6,7 +6,6 @@ namespace BrateRixStub
 {
     public partial class ZipComponent
     {
-        public bzError Zip() { throw new NotSupportedException(); }
         public bzError Delete() { throw new NotSupportedException(); }
         public bzError RepairZip() { throw new NotSupportedException(); }
         public bzError Convert(bzConversionType bctConversion) { throw new NotSupportedException(); }

@@ -29,6 +29,9 @@ Public Class BrateRix
     Public Event SkippingFile(ByVal sender As Object, ByVal e As BrateRix_SkippingFileEventArgs)
     Public Event Warning(ByVal sender As Object, ByVal e As BrateRix_WarningEventArgs)
     Public Event ReturningBuffer(ByVal sender As Object, ByVal e As BrateRix_ReturningBufferEventArgs)
+    Public Event ZippingFile(ByVal sender As Object, ByVal e As BrateRix_ZippingFileEventArgs)
+    Public Event RetrievingMemoryFile(ByVal sender As Object, ByVal e As BrateRix_RetrievingMemoryFileEventArgs)
+    Public Event RetrievingBuffer(ByVal sender As Object, ByVal e As BrateRix_RetrievingBufferEventArgs)
 
 #Region "Settings"
     Public Property ZipFileName() As String
@@ -64,6 +67,33 @@ Public Class BrateRix
         End Get
         Set(ByVal Value As String)
             m_Properties.Password = Value
+        End Set
+    End Property
+
+    Public Property SourceFolder() As String
+        Get
+            Return m_Properties.SourceFolder
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SourceFolder = Value
+        End Set
+    End Property
+
+    Public Property RecurseSubfolders() As Boolean
+        Get
+            Return m_Properties.RecurseSubfolders
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Properties.RecurseSubfolders = Value
+        End Set
+    End Property
+
+    Public Property EncryptionMethod() As bzEncryptionMethod
+        Get
+            Return m_Properties.EncryptionMethod
+        End Get
+        Set(ByVal Value As bzEncryptionMethod)
+            m_Properties.EncryptionMethod = Value
         End Set
     End Property
 
@@ -108,6 +138,10 @@ Public Class BrateRix
 
     Public Function Unzip() As bzError
         Return m_Component.Unzip()
+    End Function
+
+    Public Function Zip() As bzError
+        Return m_Component.Zip()
     End Function
 
     ''' <summary>
@@ -172,6 +206,28 @@ Public Class BrateRix
 
     Private Sub m_Component_ReturningBuffer(ByVal sFileName As String, ByVal lFilePart As Integer, ByRef vaData As Object, ByVal bEndOfData As Boolean) Handles m_Component.ReturningBuffer
         RaiseEvent ReturningBuffer(Me, New BrateRix_ReturningBufferEventArgs(sFileName, CUInt(lFilePart), vaData, bEndOfData))
+    End Sub
+    Private Sub m_Component_ZippingFile(ByRef sFileName As String, ByVal bdmSourceMedium As Global.BrateRix.bzDataMedium, ByVal sSourceFileName As String, ByRef sComment As String, ByRef bcmCompressionMethod As Global.BrateRix.bzCompressionMethod, ByVal lUncompressedSizeHigh As Integer, ByVal lUncompressedSizeLow As Integer, ByRef dtLastModified As Date, ByRef dtLastAccessed As Date, ByRef dtCreated As Date, ByRef bfaAttributes As Global.BrateRix.bzFileAttributes, ByRef bemEncryptionMethod As Global.BrateRix.bzEncryptionMethod, ByRef sPassword As String, ByVal lDiskNumber As Integer, ByRef bSkipFile As Boolean) Handles m_Component.ZippingFile
+        RaiseEvent ZippingFile(Me, New BrateRix_ZippingFileEventArgs(sFileName))
+    End Sub
+
+    Private Sub m_Component_RetrievingMemoryFile(ByRef sFileName As String, ByRef lUncompressedSizeHigh As Integer, ByRef lUncompressedSizeLow As Integer, ByRef dtLastModified As Date, ByRef dtLastAccessed As Date, ByRef dtCreated As Date, ByRef bfaAttributes As Global.BrateRix.bzFileAttributes, ByRef bFileProvided As Boolean) Handles m_Component.RetrievingMemoryFile
+        Dim e As New BrateRix_RetrievingMemoryFileEventArgs(sFileName, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lUncompressedSizeHigh, lUncompressedSizeLow), dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bFileProvided)
+        RaiseEvent RetrievingMemoryFile(Me, e)
+        sFileName = e.FileName
+        RaldaVio.BrateRixModule.ULongToHiIntegerLoInteger(e.UncompressedSize, lUncompressedSizeHigh, lUncompressedSizeLow)
+        dtLastModified = e.LastModified
+        dtLastAccessed = e.LastAccessed
+        dtCreated = e.Created
+        bfaAttributes = e.Attributes
+        bFileProvided = e.FileProvided
+    End Sub
+
+    Private Sub m_Component_RetrievingBuffer(ByVal sFileName As String, ByVal lFilePart As Integer, ByRef vaData As Object, ByRef bEndOfData As Boolean) Handles m_Component.RetrievingBuffer
+        Dim e As New BrateRix_RetrievingBufferEventArgs(sFileName, CUInt(lFilePart), vaData, bEndOfData)
+        RaiseEvent RetrievingBuffer(Me, e)
+        vaData = e.Data
+        bEndOfData = e.EndOfData
     End Sub
 #End Region
 

@@ -1356,4 +1356,23 @@ Public Class BrateRix_WarningEventArgs
 
 End Class
 
+''' <summary>
+''' Only the entry's name is passed on; the handler cannot change anything through this object.
+''' </summary>
+Public Class BrateRix_ZippingFileEventArgs
+    Inherits EventArgs
+
+    Public Sub New(ByVal FileName As String)
+        m_FileName = FileName
+    End Sub
+
+    Private m_FileName As String
+    Public ReadOnly Property FileName() As String
+        Get
+            Return m_FileName
+        End Get
+    End Property
+
+End Class
+
 End Namespace
