@@ -6,8 +6,6 @@ namespace BrateRixStub
 {
     public partial class ZipComponent
     {
-        public bzError Delete() { throw new NotSupportedException(); }
-        public bzError RepairZip() { throw new NotSupportedException(); }
         public bzError Convert(bzConversionType bctConversion) { throw new NotSupportedException(); }
     }
 }

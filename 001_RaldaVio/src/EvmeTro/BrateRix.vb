@@ -32,6 +32,8 @@ Public Class BrateRix
     Public Event ZippingFile(ByVal sender As Object, ByVal e As BrateRix_ZippingFileEventArgs)
     Public Event RetrievingMemoryFile(ByVal sender As Object, ByVal e As BrateRix_RetrievingMemoryFileEventArgs)
     Public Event RetrievingBuffer(ByVal sender As Object, ByVal e As BrateRix_RetrievingBufferEventArgs)
+    Public Event DeletingFile(ByVal sender As Object, ByVal e As BrateRix_DeletingFileEventArgs)
+    Public Event RepairingFile(ByVal sender As Object, ByVal e As BrateRix_RepairingFileEventArgs)
 
 #Region "Settings"
     Public Property ZipFileName() As String
@@ -97,6 +99,15 @@ Public Class BrateRix
         End Set
     End Property
 
+    Public Property OutputFileName() As String
+        Get
+            Return m_Properties.OutputFileName
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.OutputFileName = Value
+        End Set
+    End Property
+
     Public ReadOnly Property FilesToProcess() As Global.BrateRix.BrateRixList
         Get
             Return m_Properties.FilesToProcess
@@ -142,6 +153,14 @@ Public Class BrateRix
 
     Public Function Zip() As bzError
         Return m_Component.Zip()
+    End Function
+
+    Public Function Delete() As bzError
+        Return m_Component.Delete()
+    End Function
+
+    Public Function RepairZip() As bzError
+        Return m_Component.RepairZip()
     End Function
 
     ''' <summary>
@@ -228,6 +247,15 @@ Public Class BrateRix
         RaiseEvent RetrievingBuffer(Me, e)
         vaData = e.Data
         bEndOfData = e.EndOfData
+    End Sub
+    Private Sub m_Component_DeletingFile(ByVal sFileName As String, ByVal sComment As String, ByVal bcmCompressionMethod As Global.BrateRix.bzCompressionMethod, ByVal lUncompressedSizeHigh As Integer, ByVal lUncompressedSizeLow As Integer, ByVal lCompressedSizeHigh As Integer, ByVal lCompressedSizeLow As Integer, ByVal nCompressionFactor As Short, ByVal lCRC32 As Integer, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal bfaAttributes As Global.BrateRix.bzFileAttributes, ByVal bemEncryptionMethod As Global.BrateRix.bzEncryptionMethod, ByRef bSkipFile As Boolean) Handles m_Component.DeletingFile
+        Dim e As New BrateRix_DeletingFileEventArgs(sFileName, sComment, bcmCompressionMethod, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lUncompressedSizeHigh, lUncompressedSizeLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lCompressedSizeHigh, lCompressedSizeLow), nCompressionFactor, CUInt(lCRC32 And &HFFFFFFFFL), dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, bSkipFile)
+        RaiseEvent DeletingFile(Me, e)
+        bSkipFile = e.SkipFile
+    End Sub
+
+    Private Sub m_Component_RepairingFile(ByVal sFileName As String, ByVal sComment As String, ByVal bcmCompressionMethod As Global.BrateRix.bzCompressionMethod, ByVal lUncompressedSizeHigh As Integer, ByVal lUncompressedSizeLow As Integer, ByVal lCompressedSizeHigh As Integer, ByVal lCompressedSizeLow As Integer, ByVal nCompressionFactor As Short, ByVal lCRC32 As Integer, ByVal dtLastModified As Date, ByVal dtLastAccessed As Date, ByVal dtCreated As Date, ByVal bfaAttributes As Global.BrateRix.bzFileAttributes, ByVal bemEncryptionMethod As Global.BrateRix.bzEncryptionMethod, ByVal lDiskNumber As Integer) Handles m_Component.RepairingFile
+        RaiseEvent RepairingFile(Me, New BrateRix_RepairingFileEventArgs(sFileName, sComment, bcmCompressionMethod, RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lUncompressedSizeHigh, lUncompressedSizeLow), RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(lCompressedSizeHigh, lCompressedSizeLow), nCompressionFactor, CUInt(lCRC32 And &HFFFFFFFFL), dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, CUInt(lDiskNumber)))
     End Sub
 #End Region
 
