@@ -193,7 +193,7 @@ namespace BrateRixStub
         {
             byte[] header = new byte[30];
             Data.Position = entry.LocalHeader;
-            if (Data.Read(header, 0, 30) != 30 || BitConverter.ToUInt32(header, 0) != 0x04034b50) throw new InvalidDataException();
+            if (ZipFormat.ReadFully(Data, header) != 30 || BitConverter.ToUInt32(header, 0) != 0x04034b50) throw new InvalidDataException();
             Data.Position = entry.LocalHeader + 30 + BitConverter.ToUInt16(header, 26) + BitConverter.ToUInt16(header, 28);
             byte[] raw = new byte[entry.CompressedSize];
             if (ZipFormat.ReadFully(Data, raw) != raw.Length) throw new EndOfStreamException();

@@ -108,6 +108,69 @@ Public Class BrateRix
         End Set
     End Property
 
+    Public Property SfxFileName() As String
+        Get
+            Return m_Properties.SfxFileName
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SfxFileName = Value
+        End Set
+    End Property
+
+    Public Property SfxDefaultDestinationFolder() As String
+        Get
+            Return m_Properties.SfxDefaultDestinationFolder
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SfxDefaultDestinationFolder = Value
+        End Set
+    End Property
+
+    Public Property SfxMessages(ByVal Index As bzSfxMessages) As String
+        Get
+            Return m_Properties.SfxMessages(Index)
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SfxMessages(Index) = Value
+        End Set
+    End Property
+
+    Public Property SfxReadmeFile() As String
+        Get
+            Return m_Properties.SfxReadmeFile
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SfxReadmeFile = Value
+        End Set
+    End Property
+
+    Public Property SfxRunAfter() As String
+        Get
+            Return m_Properties.SfxRunAfter
+        End Get
+        Set(ByVal Value As String)
+            m_Properties.SfxRunAfter = Value
+        End Set
+    End Property
+
+    Public Property SfxRequireAdmin() As Boolean
+        Get
+            Return m_Properties.SfxRequireAdmin
+        End Get
+        Set(ByVal Value As Boolean)
+            m_Properties.SfxRequireAdmin = Value
+        End Set
+    End Property
+
+    Public Property SplitSize() As ULong
+        Get
+            Return RaldaVio.BrateRixModule.HiIntegerLoIntegerToULong(m_Properties.SplitSizeHigh, m_Properties.SplitSize)
+        End Get
+        Set(ByVal Value As ULong)
+            RaldaVio.BrateRixModule.ULongToHiIntegerLoInteger(Value, m_Properties.SplitSizeHigh, m_Properties.SplitSize)
+        End Set
+    End Property
+
     Public ReadOnly Property FilesToProcess() As Global.BrateRix.BrateRixList
         Get
             Return m_Properties.FilesToProcess
@@ -161,6 +224,10 @@ Public Class BrateRix
 
     Public Function RepairZip() As bzError
         Return m_Component.RepairZip()
+    End Function
+
+    Public Function Convert(ByVal ConversionType As bzConversionType) As bzError
+        Return m_Component.Convert(ConversionType)
     End Function
 
     ''' <summary>

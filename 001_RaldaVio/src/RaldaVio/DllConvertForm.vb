@@ -100,6 +100,37 @@ Friend Class DllConvertForm
 
     End Sub
 
+    Private Sub ConvertButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+        Dim ErrorCode As EvmeTro.bzError
+
+        ResultsTextBox.Text = ""
+
+        BrateRix1.ZipFileName = ZipFileNameTextBox.Text
+        BrateRix1.SfxFileName = SfxFileNameTextBox.Text
+        BrateRix1.SfxDefaultDestinationFolder = SfxDestinationFolderTextBox.Text
+        BrateRix1.SfxMessages(EvmeTro.bzSfxMessages.bsmStartup) = SfxStartupMessageTextBox.Text
+        BrateRix1.SfxMessages(EvmeTro.bzSfxMessages.bsmAboutBox) = SfxAboutMessageTextBox.Text
+        BrateRix1.SfxReadmeFile = SfxReadmeFileTextBox.Text
+        BrateRix1.SfxRunAfter = SfxRunAfterTextBox.Text
+        BrateRix1.SfxRequireAdmin = SfxRequireAdminCheckBox.Checked
+        ' Above 0, the zip written from a self-extractor is split into volumes of this many bytes.
+        BrateRix1.SplitSize = CULng(SplitSizeTextBox.Text)
+
+        If ConversionTypeComboBox.SelectedIndex = 0 Then 'Zip to Sfx
+            ErrorCode = BrateRix1.Convert(EvmeTro.bzConversionType.bctZipToSfx)
+        Else 'Sfx to Zip
+            ErrorCode = BrateRix1.Convert(EvmeTro.bzConversionType.bctSfxToZip)
+        End If
+
+        If ErrorCode <> EvmeTro.bzError.berrSuccess Then
+            ResultsTextBox.Text = ResultsTextBox.Text + "Error encountered during operation: " + EvmeTro.BrateRix.GetDescription(EvmeTro.bzValueType.bvtError, ErrorCode)
+        Else
+            ResultsTextBox.Text = ResultsTextBox.Text + "Operation completed successfully!"
+        End If
+
+    End Sub
+
     Private Sub DllConvertForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The close is never cancelled here; a running operation is only flagged to stop.
