@@ -214,9 +214,17 @@ namespace BrateRixStub
                 : bvtType == bzValueType.bvtWarning ? WarningTexts
                 : bvtType == bzValueType.bvtSkippingReason ? SkippingTexts : null;
             if (texts != null) return texts.TryGetValue(lValue, out text) ? text : "Unknown value (" + lValue + ")";
-            Type type = Type.GetType("BrateRix.bz" + bvtType.ToString().Substring(3) + ", Interop.BrateRix");
-            return (type != null ? Enum.GetName(type, lValue) : null) ?? lValue.ToString();
+            int index = (int)bvtType;
+            return (index >= 0 && index < ValueTypes.Length ? Enum.GetName(ValueTypes[index], lValue) : null) ?? lValue.ToString();
         }
+
+        /// <summary>The enum of each bzValueType, in its order.</summary>
+        private static readonly Type[] ValueTypes =
+        {
+            typeof(bzError), typeof(bzWarning), typeof(bzSkippingReason), typeof(bzOperation), typeof(bzDataMedium),
+            typeof(bzCompressionMethod), typeof(bzEncryptionMethod), typeof(bzFileAttributes), typeof(bzTimestamps),
+            typeof(bzConversionType), typeof(bzSfxMessage), typeof(bzUnicodeMode), typeof(bzSfxGui), typeof(bzSfxExistingFileBehavior),
+        };
 
         private static readonly Dictionary<int, string> ErrorTexts = new Dictionary<int, string>
         {
