@@ -41,10 +41,7 @@ namespace BrateRixStub
                                 processedBytes += entry.Size;
                                 outputBytes += raw.Length;
                             }
-                            writer.Finish(reader.Comment, (written, count) =>
-                            {
-                                if (WritingContentsTable != null) WritingContentsTable(written, count, (short)(written * 100 / count));
-                            });
+                            writer.Finish(reader.Comment, WritingEntry);
                         }
                     }
                     catch (IOException) { return toSfx ? bzError.berrWriteSfxFile : bzError.berrWriteZipFile; }

@@ -145,10 +145,7 @@ namespace BrateRixStub
                             writer.Add(entry, raw);
                         }
                     for (int i = 0; i < added.Count; i++) writer.Add(added[i], addedData[i]);
-                    writer.Finish(existing == null ? "" : existing.Comment, (written, count) =>
-                    {
-                        if (WritingContentsTable != null) WritingContentsTable(written, count, (short)(written * 100 / count));
-                    });
+                    writer.Finish(existing == null ? "" : existing.Comment, WritingEntry);
                 }
             }
             catch (IOException) { File.Delete(temp); return bzError.berrWriteTempFile; }

@@ -269,8 +269,8 @@ namespace BrateRixStub
             written.Add(entry);
         }
 
-        /// <summary>Writes the central directory and the end record; returns the volume count.</summary>
-        public int Finish(string comment, Action<int, int> writingEntry)
+        /// <summary>Writes the central directory and the end record.</summary>
+        public void Finish(string comment, Action<int, int> writingEntry)
         {
             MemoryStream cd = new MemoryStream();
             BinaryWriter w = new BinaryWriter(cd);
@@ -309,7 +309,6 @@ namespace BrateRixStub
                     File.Move(volumes[i], target);
                 }
             }
-            return volumes.Count;
         }
 
         public void Dispose() { if (current != null) current.Dispose(); }

@@ -130,6 +130,11 @@ namespace BrateRixStub
             }, out reader);
         }
 
+        private void WritingEntry(int written, int count)
+        {
+            if (WritingContentsTable != null) WritingContentsTable(written, count, (short)(written * 100 / count));
+        }
+
         private string AskForDisk(int disk, string volume)
         {
             string folder = "";
