@@ -17,11 +17,12 @@ Public Class DeleteRepairTests
         Using Form As New DllDeleteForm
             Form.Show()
             Form.ZipFileNameTextBox.Text = ZipPath
-            Form.FilesToProcessTextBox.Text = "*.log"
+            ' Two masks on two lines, ended by LF alone as Mono's text box ends them.
+            Form.FilesToProcessTextBox.Text = "*.log" & vbLf & "c.txt"
             Form.DeleteButton.PerformClick()
-            Assert.Equal("DeletingFile: b.log... " & vbNewLine & "Operation completed successfully!", Form.ResultsTextBox.Text)
+            Assert.Equal("DeletingFile: b.log... " & vbNewLine & "DeletingFile: c.txt... " & vbNewLine & "Operation completed successfully!", Form.ResultsTextBox.Text)
         End Using
-        Assert.Equal({"a.txt", "c.txt"}, EntryNames(ZipPath))
+        Assert.Equal({"a.txt"}, EntryNames(ZipPath))
     End Sub
 
     <Fact>

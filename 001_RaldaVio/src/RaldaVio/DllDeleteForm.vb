@@ -49,7 +49,7 @@ Friend Class DllDeleteForm
         BrateRix1.FilesToProcess.Clear()
         ' One mask a line: the entries that match them are deleted.
         If FilesToProcessTextBox.Text <> "" Then
-            FileList = Split(FilesToProcessTextBox.Text, vbCrLf)
+            FileList = FilesToProcessTextBox.Lines
             For i As Integer = 0 To UBound(FileList)
                 BrateRix1.FilesToProcess.Add(FileList(i))
             Next

@@ -137,9 +137,9 @@ Friend Class DllUnzipForm
 
         'add each line in the files to process text box to the files to process collection in BrateRix1
         If FilesToProcessTextBox.Text <> "" Then
-            ' Lines must be separated by CR LF, as the multiline text box produces, and each
-            ' becomes one entry. Empty text is skipped so that no empty entry is added.
-            FileList = Split(FilesToProcessTextBox.Text, vbCrLf)
+            ' Each line of the box, ended by CR LF or LF alone, becomes one entry.
+            ' Empty text is skipped so that no empty entry is added.
+            FileList = FilesToProcessTextBox.Lines
             For i As Integer = 0 To UBound(FileList)
                 BrateRix1.FilesToProcess.Add(FileList(i))
             Next

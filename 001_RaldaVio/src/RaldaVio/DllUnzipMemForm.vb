@@ -65,7 +65,7 @@ Friend Class DllUnzipMemForm
         BrateRix1.FilesToProcess.Clear()
         ' One mask a line; empty text means every entry.
         If FilesToProcessTextBox.Text <> "" Then
-            FileList = Split(FilesToProcessTextBox.Text, vbCrLf)
+            FileList = FilesToProcessTextBox.Lines
             For i As Integer = 0 To UBound(FileList)
                 BrateRix1.FilesToProcess.Add(FileList(i))
             Next
