@@ -55,6 +55,11 @@ Public Class ConvertTests
         Assert.Equal(EvmeTro.bzError.berrSuccess, Component.List())
         Assert.Equal({"big.txt", "small.txt"}, Names.ToArray())
 
+        ' A split archive is not updated: Delete leaves it as it was.
+        Dim Before() As Byte = File.ReadAllBytes(SplitPath)
+        Assert.Equal(EvmeTro.bzError.berrUpdateSplitZip, Component.Delete())
+        Assert.Equal(Before, File.ReadAllBytes(SplitPath))
+
         ' A volume moved away is asked for; unless a folder is given the listing fails.
         Dim Elsewhere As String = NewFolder()
         File.Move(Path.Combine(Folder, "split.z01"), Path.Combine(Elsewhere, "split.z01"))

@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.IO.Compression
 
 Namespace RaldaVio
@@ -58,6 +59,49 @@ Public Class DeleteRepairTests
             Assert.Equal({"a.txt", "b.txt", "c.txt"}, Archive.Entries.Select(Function(Entry) Entry.FullName).ToArray())
             Assert.Equal("gamma", New StreamReader(Archive.GetEntry("c.txt").Open()).ReadToEnd())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub RepairAsksBeforeReplacingAnExistingOutput()
+        Dim ZipPath As String = WriteZip(Path.Combine(NewFolder(), "in.zip"), "a.txt", "alpha")
+        Dim OutputPath As String = Path.Combine(NewFolder(), "out.zip")
+        File.WriteAllText(OutputPath, "old output")
+        Dim Replace As Boolean = False
+        Dim Component As New EvmeTro.BrateRix
+        AddHandler Component.ReplacingFile, Sub(Sender, e)
+                                                Assert.Equal(10UL, e.OrigSize)
+                                                e.ReplaceFile = Replace
+                                            End Sub
+        Component.ZipFileName = ZipPath
+        Component.OutputFileName = OutputPath
+        Assert.Equal(EvmeTro.bzError.berrUserAbort, Component.RepairZip())
+        Assert.Equal("old output", File.ReadAllText(OutputPath))
+        Replace = True
+        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.RepairZip())
+        Assert.Equal({"a.txt"}, EntryNames(OutputPath))
+    End Sub
+
+    <Fact>
+    Public Sub RepairSkipsAnEntryCutOffBeforeItsDataDescriptor()
+        Dim Source As String = NewFolder()
+        File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
+        File.WriteAllText(Path.Combine(Source, "b.txt"), String.Join(",", Enumerable.Range(0, 3000).Select(Function(i) (i * 7919 Mod 10007).ToString())))
+        ' zip writes to a pipe with data descriptors: the sizes follow each entry's data.
+        Dim ZipPath As String = Path.Combine(NewFolder(), "piped.zip")
+        Dim Info As New ProcessStartInfo("sh", "-c ""zip -q - a.txt b.txt | cat > '" & ZipPath & "'""")
+        Info.WorkingDirectory = Source
+        Info.UseShellExecute = False
+        Process.Start(Info).WaitForExit()
+        Dim Bytes() As Byte = File.ReadAllBytes(ZipPath)
+        File.WriteAllBytes(ZipPath, Bytes.Take(2000).ToArray())
+        Dim Reasons As New List(Of EvmeTro.bzSkippingReason)
+        Dim Component As New EvmeTro.BrateRix
+        AddHandler Component.SkippingFile, Sub(Sender, e) Reasons.Add(e.SkippingReason)
+        Component.ZipFileName = ZipPath
+        Component.OutputFileName = Path.Combine(NewFolder(), "fixed.zip")
+        Assert.Equal(EvmeTro.bzError.berrFilesSkipped, Component.RepairZip())
+        Assert.Equal({EvmeTro.bzSkippingReason.bsrReadFile}, Reasons.ToArray())
+        Assert.Equal({"a.txt"}, EntryNames(Component.OutputFileName))
     End Sub
 
 End Class

@@ -37,6 +37,24 @@ Public Class UnzipTests
     End Sub
 
     <Fact>
+    Public Sub UnzipMemFormWritesNothingOnDisk()
+        Dim ZipPath As String = WriteZip(Path.Combine(NewFolder(), "dirs.zip"), "dir/", "", "dir/a.txt", "in a folder")
+        Dim Current As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = NewFolder()
+        Try
+            Using Form As New DllUnzipMemForm
+                Form.Show()
+                Form.ZipFileNameTextBox.Text = ZipPath
+                Form.UnzipButton.PerformClick()
+                Assert.Equal("dir/a.txt:" & vbNewLine & "in a folder" & vbNewLine & "Operation completed successfully!", Form.ResultsTextBox.Text)
+            End Using
+            Assert.Empty(Directory.GetFileSystemEntries(Environment.CurrentDirectory))
+        Finally
+            Environment.CurrentDirectory = Current
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsAskedAgainUntilItFitsOrIsCancelled()
         Dim Source As String = NewFolder()
         File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
@@ -62,16 +80,19 @@ Public Class UnzipTests
     End Sub
 
     <Fact>
-    Public Sub ExistingFileIsKeptUnlessReplacingFileSaysYes()
+    Public Sub ExistingFileIsKeptAndSkippedUnlessReplacingFileSaysYes()
         Dim ZipPath As String = WriteZip(Path.Combine(NewFolder(), "r.zip"), "r.txt", "from zip")
         Dim Destination As String = NewFolder()
         File.WriteAllText(Path.Combine(Destination, "r.txt"), "on disk")
         Dim Replace As Boolean = False
+        Dim Reasons As New List(Of EvmeTro.bzSkippingReason)
         Dim Component As New EvmeTro.BrateRix
         AddHandler Component.ReplacingFile, Sub(Sender, e) e.ReplaceFile = Replace
+        AddHandler Component.SkippingFile, Sub(Sender, e) Reasons.Add(e.SkippingReason)
         Component.ZipFileName = ZipPath
         Component.DestinationFolder = Destination
-        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Unzip())
+        Assert.Equal(EvmeTro.bzError.berrFilesSkipped, Component.Unzip())
+        Assert.Equal({EvmeTro.bzSkippingReason.bsrUserReplace}, Reasons.ToArray())
         Assert.Equal("on disk", File.ReadAllText(Path.Combine(Destination, "r.txt")))
         Replace = True
         Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Unzip())

@@ -65,6 +65,16 @@ Public Class ZipTests
     End Sub
 
     <Fact>
+    Public Sub ZipFormWithAnEmptyZipNameLogsAnError()
+        Using Form As New DllZipForm
+            Form.Show()
+            Form.SourceFolderTextBox.Text = SourceFolder()
+            Form.ZipButton.PerformClick()
+            Assert.Equal("Error encountered during operation: The zip file does not exist.", Form.ResultsTextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MasksAndRecursionChooseTheFiles()
         Dim Source As String = SourceFolder()
         Dim Component As New EvmeTro.BrateRix

@@ -1,6 +1,7 @@
 // Stand-in for the BrateRix zip component (a Windows COM/ActiveX control and DLL that can't be had
 // here): converting between a zip and a self-extractor. The self-extractor's stub is a placeholder
 // block that holds the SFX settings as text; no extractor program can be had here.
+using System;
 using System.IO;
 using System.Text;
 using BrateRix;
@@ -35,16 +36,18 @@ namespace BrateRixStub
                                 if (Abort) return bzError.berrUserAbort;
                                 total++;
                                 totalBytes += entry.Size;
-                                byte[] raw = reader.ReadRaw(entry);
+                                byte[] raw;
+                                try { raw = reader.ReadRaw(entry); }
+                                catch (Exception) { return bzError.berrInvalidZipStructure; }
                                 writer.Add(entry, raw);
                                 processed++;
                                 processedBytes += entry.Size;
                                 outputBytes += raw.Length;
                             }
-                            writer.Finish(reader.Comment, WritingEntry);
+                            if (!writer.Finish(reader.Comment, written => MayReplace(target, written))) return bzError.berrUserAbort;
                         }
                     }
-                    catch (IOException) { return toSfx ? bzError.berrWriteSfxFile : bzError.berrWriteZipFile; }
+                    catch (Exception) { return toSfx ? bzError.berrWriteSfxFile : bzError.berrWriteZipFile; }
                 }
                 return bzError.berrSuccess;
             });

@@ -18,6 +18,7 @@ namespace BrateRixStub
                 if (opened != bzError.berrSuccess) return opened;
                 using (reader)
                 {
+                    if (reader.Data.Starts.Count > 1) return bzError.berrUpdateSplitZip;
                     List<ZipEntry> deleted = new List<ZipEntry>();
                     foreach (ZipEntry entry in reader.Entries)
                     {
@@ -74,9 +75,11 @@ namespace BrateRixStub
                     entry.Extra = new byte[extraLength];
                     Array.Copy(data, at + 30 + nameLength, entry.Extra, 0, extraLength);
                     if (entry.Name.EndsWith("/")) entry.ExternalAttributes = 0x10;
-                    // With a data descriptor the sizes and the CRC follow the data.
-                    int descriptor = (entry.Flags & 8) != 0 && entry.CompressedSize == 0 ? Find(data, 0x08074b50, start) : -1;
-                    if (descriptor >= 0 && descriptor + 16 <= data.Length)
+                    // With a data descriptor the sizes and the CRC follow the data; without it the entry is cut off.
+                    bool described = (entry.Flags & 8) != 0 && entry.CompressedSize == 0;
+                    int descriptor = described ? Find(data, 0x08074b50, start) : -1;
+                    bool found = descriptor >= 0 && descriptor + 16 <= data.Length;
+                    if (found)
                     {
                         entry.CompressedSize = descriptor - start;
                         entry.Crc = BitConverter.ToUInt32(data, descriptor + 4);
@@ -84,7 +87,7 @@ namespace BrateRixStub
                     }
                     total++;
                     totalBytes += entry.Size;
-                    if (start + entry.CompressedSize > data.Length)
+                    if (start + entry.CompressedSize > data.Length || (described && !found))
                     {
                         Skip(entry, bzDataMedium.bdmDisk, ZipFileName, bzSkippingReason.bsrReadFile);
                         break;
@@ -108,7 +111,7 @@ namespace BrateRixStub
                     using (ZipWriter writer = new ZipWriter(OutputFileName, 0, null))
                     {
                         for (int i = 0; i < entries.Count; i++) writer.Add(entries[i], raws[i]);
-                        writer.Finish("", (written, count) => { });
+                        if (!writer.Finish("", written => MayReplace(OutputFileName, written))) return bzError.berrUserAbort;
                     }
                 }
                 catch (Exception) { return bzError.berrWriteZipFile; }

@@ -53,12 +53,6 @@ namespace BrateRixStub
         private void UnzipEntry(ZipReader reader, ZipEntry entry, ref string password)
         {
             string destination = Target(entry);
-            if (entry.IsFolder)
-            {
-                if (PreservePaths) Directory.CreateDirectory(destination);
-                processed++;
-                return;
-            }
             bzDataMedium medium = bzDataMedium.bdmDisk;
             DateTime modified = entry.Modified, accessed = modified, created = modified;
             bzFileAttributes attributes = entry.Attributes;
@@ -69,15 +63,19 @@ namespace BrateRixStub
                     High(entry.CompressedSize), (int)entry.CompressedSize, entry.CompressionFactor, (int)entry.Crc, ref modified, ref accessed,
                     ref created, ref attributes, entry.EncryptionMethod, ref entryPassword, entry.Disk, ref skip);
             if (skip) return;
-            if (medium == bzDataMedium.bdmDisk && File.Exists(destination))
+            // A folder is created only where its destination stays the disk.
+            if (entry.IsFolder)
             {
-                bool replace = false;
-                FileInfo existing = new FileInfo(destination);
-                if (ReplacingFile != null)
-                    ReplacingFile(entry.Name, entry.Comment, High(entry.Size), (int)entry.Size, modified, accessed, created, attributes,
-                        High(existing.Length), (int)existing.Length, existing.LastWriteTime, existing.LastAccessTime, existing.CreationTime,
-                        (bzFileAttributes)((int)existing.Attributes & 0x37), ref replace);
-                if (!replace) return;
+                try { if (medium == bzDataMedium.bdmDisk && PreservePaths) Directory.CreateDirectory(destination); }
+                catch (Exception) { Skip(entry, medium, destination, bzSkippingReason.bsrWriteFile); return; }
+                processed++;
+                return;
+            }
+            if (medium == bzDataMedium.bdmDisk && File.Exists(destination)
+                && !MayReplace(destination, entry.Name, entry.Comment, entry.Size, modified, accessed, created, attributes))
+            {
+                Skip(entry, medium, destination, bzSkippingReason.bsrUserReplace);
+                return;
             }
             byte[] raw, data;
             try { raw = reader.ReadRaw(entry); }

@@ -13,6 +13,7 @@ namespace BrateRixStub
         {
             return Run(bzOperation.boZipping, () =>
             {
+                if (string.IsNullOrEmpty(ZipFileName)) return bzError.berrNoZipFile;
                 ZipReader existing = null;
                 if (File.Exists(ZipFileName))
                 {
@@ -21,6 +22,7 @@ namespace BrateRixStub
                 }
                 using (existing)
                 {
+                    if (existing != null && existing.Data.Starts.Count > 1) return bzError.berrUpdateSplitZip;
                     List<ZipEntry> added = new List<ZipEntry>();
                     List<byte[]> addedData = new List<byte[]>();
                     Dictionary<string, bool> names = new Dictionary<string, bool>(StringComparer.OrdinalIgnoreCase);
@@ -145,10 +147,10 @@ namespace BrateRixStub
                             writer.Add(entry, raw);
                         }
                     for (int i = 0; i < added.Count; i++) writer.Add(added[i], addedData[i]);
-                    writer.Finish(existing == null ? "" : existing.Comment, WritingEntry);
+                    writer.Finish(existing == null ? "" : existing.Comment, null);
                 }
             }
-            catch (IOException) { File.Delete(temp); return bzError.berrWriteTempFile; }
+            catch (IOException) { return bzError.berrWriteTempFile; }
             catch (UnauthorizedAccessException) { return bzError.berrOpenTempFile; }
             if (existing != null) existing.Dispose();
             try

@@ -205,7 +205,8 @@ namespace BrateRixStub
 
     /// <summary>
     /// Writes an archive: each entry's local header and stored bytes, then the central directory.
-    /// With a split size above 0 it writes volumes name.z01, name.z02, .. and last name.zip.
+    /// With a split size above 0 it writes volumes name.z01, name.z02, .. and last name.zip. The
+    /// volumes are written under names of their own and take their places only when finished.
     /// </summary>
     internal sealed class ZipWriter : IDisposable
     {
@@ -217,7 +218,7 @@ namespace BrateRixStub
 
         public ZipWriter(string path, long splitSize, byte[] prefix)
         {
-            this.path = path;
+            this.path = Path.GetFullPath(path);
             this.splitSize = splitSize;
             NextVolume();
             if (prefix != null) current.Write(prefix, 0, prefix.Length);
@@ -227,7 +228,7 @@ namespace BrateRixStub
         private void NextVolume()
         {
             if (current != null) current.Dispose();
-            volumes.Add(splitSize > 0 ? path + ".part" + (volumes.Count + 1) : path);
+            volumes.Add(path + ".part" + (volumes.Count + 1));
             current = new FileStream(volumes[volumes.Count - 1], FileMode.Create, FileAccess.Write);
         }
 
@@ -269,8 +270,12 @@ namespace BrateRixStub
             written.Add(entry);
         }
 
-        /// <summary>Writes the central directory and the end record.</summary>
-        public void Finish(string comment, Action<int, int> writingEntry)
+        /// <summary>
+        /// Writes the central directory and the end record, and moves the volumes into place. Where a
+        /// file stands at the archive's path, mayReplace (given the new file) is asked first; when it
+        /// says no, nothing is moved and Finish returns false.
+        /// </summary>
+        public bool Finish(string comment, Func<FileInfo, bool> mayReplace)
         {
             MemoryStream cd = new MemoryStream();
             BinaryWriter w = new BinaryWriter(cd);
@@ -284,7 +289,6 @@ namespace BrateRixStub
                 w.Write((ushort)name.Length); w.Write((ushort)entry.Extra.Length); w.Write((ushort)entryComment.Length);
                 w.Write((ushort)entry.Disk); w.Write(entry.InternalAttributes); w.Write(entry.ExternalAttributes); w.Write((uint)entry.Offset);
                 w.Write(name); w.Write(entry.Extra); w.Write(entryComment);
-                writingEntry(i + 1, written.Count);
             }
             byte[] archiveComment = Encoding.UTF8.GetBytes(comment ?? "");
             if (splitSize > 0 && splitSize - current.Position < Math.Min(splitSize, cd.Length)) NextVolume();
@@ -300,18 +304,23 @@ namespace BrateRixStub
             Write(end.ToArray(), false);
             current.Dispose();
             current = null;
-            if (splitSize > 0)
+            if (File.Exists(path) && mayReplace != null && !mayReplace(new FileInfo(volumes[volumes.Count - 1]))) return false;
+            for (int i = 0; i < volumes.Count; i++)
             {
-                for (int i = 0; i < volumes.Count; i++)
-                {
-                    string target = i == volumes.Count - 1 ? path : ZipFormat.VolumeName(path, i + 1);
-                    if (File.Exists(target)) File.Delete(target);
-                    File.Move(volumes[i], target);
-                }
+                string target = i == volumes.Count - 1 ? path : ZipFormat.VolumeName(path, i + 1);
+                if (File.Exists(target)) File.Delete(target);
+                File.Move(volumes[i], target);
             }
+            return true;
         }
 
-        public void Dispose() { if (current != null) current.Dispose(); }
+        /// <summary>Closes the volume being written, and deletes the volumes that did not take their places.</summary>
+        public void Dispose()
+        {
+            if (current != null) current.Dispose();
+            foreach (string volume in volumes)
+                if (File.Exists(volume)) File.Delete(volume);
+        }
     }
 
     /// <summary>Deflate, CRC-32, DOS times, and the two kinds of zip encryption.</summary>

@@ -130,11 +130,6 @@ namespace BrateRixStub
             }, out reader);
         }
 
-        private void WritingEntry(int written, int count)
-        {
-            if (WritingContentsTable != null) WritingContentsTable(written, count, (short)(written * 100 / count));
-        }
-
         private string AskForDisk(int disk, string volume)
         {
             string folder = "";
@@ -165,6 +160,26 @@ namespace BrateRixStub
                 foreach (string name in names) found = found || MaskList.Matches(mask, name);
                 if (!found) RaiseWarning(mask, bzWarning.bwrFileNotMatched);
             }
+        }
+
+        /// <summary>Raises ReplacingFile for the file at existingPath; true when the handler says to replace it.</summary>
+        private bool MayReplace(string existingPath, string name, string comment, long size, DateTime modified, DateTime accessed,
+            DateTime created, bzFileAttributes attributes)
+        {
+            bool replace = false;
+            FileInfo existing = new FileInfo(existingPath);
+            if (ReplacingFile != null)
+                ReplacingFile(name, comment, High(size), (int)size, modified, accessed, created, attributes,
+                    High(existing.Length), (int)existing.Length, existing.LastWriteTime, existing.LastAccessTime, existing.CreationTime,
+                    DiskAttributes(existing), ref replace);
+            return replace;
+        }
+
+        /// <summary>MayReplace for an archive that takes the place of target, as the file written holds it.</summary>
+        private bool MayReplace(string target, FileInfo written)
+        {
+            return MayReplace(target, target, "", written.Length, written.LastWriteTime, written.LastAccessTime, written.CreationTime,
+                DiskAttributes(written));
         }
 
         private void Skip(ZipEntry entry, bzDataMedium medium, string externalName, bzSkippingReason reason)
@@ -219,17 +234,8 @@ namespace BrateRixStub
                 : bvtType == bzValueType.bvtWarning ? WarningTexts
                 : bvtType == bzValueType.bvtSkippingReason ? SkippingTexts : null;
             if (texts != null) return texts.TryGetValue(lValue, out text) ? text : "Unknown value (" + lValue + ")";
-            int index = (int)bvtType;
-            return (index >= 0 && index < ValueTypes.Length ? Enum.GetName(ValueTypes[index], lValue) : null) ?? lValue.ToString();
+            return lValue.ToString();
         }
-
-        /// <summary>The enum of each bzValueType, in its order.</summary>
-        private static readonly Type[] ValueTypes =
-        {
-            typeof(bzError), typeof(bzWarning), typeof(bzSkippingReason), typeof(bzOperation), typeof(bzDataMedium),
-            typeof(bzCompressionMethod), typeof(bzEncryptionMethod), typeof(bzFileAttributes), typeof(bzTimestamps),
-            typeof(bzConversionType), typeof(bzSfxMessage), typeof(bzUnicodeMode), typeof(bzSfxGui), typeof(bzSfxExistingFileBehavior),
-        };
 
         private static readonly Dictionary<int, string> ErrorTexts = new Dictionary<int, string>
         {
