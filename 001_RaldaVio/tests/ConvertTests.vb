@@ -34,6 +34,10 @@ Public Class ConvertTests
         Dim BackPath As String = Path.Combine(Folder, "back.zip")
         Assert.Equal("Operation completed successfully!", Convert(BackPath, SfxPath, False, "0"))
         Assert.Equal(Contents(ZipPath), Contents(BackPath))
+
+        ' A split size that is no unsigned number is logged, and nothing is written.
+        Assert.StartsWith("Error encountered during operation:", Convert(ZipPath, Path.Combine(Folder, "bad.exe"), True, "abc"))
+        Assert.False(File.Exists(Path.Combine(Folder, "bad.exe")))
     End Sub
 
     <Fact>

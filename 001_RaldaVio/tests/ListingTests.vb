@@ -22,6 +22,18 @@ Public Class ListingTests
             Form.MinSizeTextBox.Text = "100"
             Form.ListButton.PerformClick()
             Assert.Equal({"big.txt"}, Form.ResultsListView.Items.Cast(Of ListViewItem)().Select(Function(Item) Item.Text).ToArray())
+
+            ' The largest size there is, its top bit set, lets every entry through; text that is no
+            ' date is reported, and nothing is listed.
+            Dim Shown As List(Of Form) = CloseWhenShown("Error")
+            Form.MinSizeTextBox.Text = "0"
+            Form.MaxSizeTextBox.Text = CStr(ULong.MaxValue)
+            Form.ListButton.PerformClick()
+            Assert.Equal(2, Form.ResultsListView.Items.Count)
+            Form.MinDateTextBox.Text = "not a date"
+            Form.ListButton.PerformClick()
+            Assert.Single(Shown)
+            Assert.Empty(Form.ResultsListView.Items)
         End Using
     End Sub
 

@@ -36,4 +36,23 @@ Friend Module TestZips
         Return ZipPath
     End Function
 
+    ''' <summary>
+    ''' Once a window titled Title shows, runs Answer on it and, if it is still open, closes it as
+    ''' its close box does. The list returned then holds that window.
+    ''' </summary>
+    Friend Function CloseWhenShown(ByVal Title As String, Optional ByVal Answer As Action(Of Form) = Nothing) As List(Of Form)
+        Dim Shown As New List(Of Form)
+        Dim Poll As New Timer With {.Interval = 50}
+        AddHandler Poll.Tick, Sub()
+                                  Dim Open As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(Window) Window.Visible AndAlso Window.Text = Title)
+                                  If Open Is Nothing Then Return
+                                  Poll.Dispose()
+                                  Shown.Add(Open)
+                                  If Answer IsNot Nothing Then Answer(Open)
+                                  If Open.Visible Then Open.Close()
+                              End Sub
+        Poll.Start()
+        Return Shown
+    End Function
+
 End Module

@@ -19,6 +19,11 @@ Public Class UnzipTests
             Form.UnzipButton.PerformClick()
             Assert.EndsWith("Operation completed successfully!", Form.ResultsTextBox.Text)
             Assert.Contains("UnzippingFile: sub/secret.txt", Form.ResultsTextBox.Text)
+
+            ' A size that is no unsigned number is logged, and nothing is unzipped.
+            Form.MaxSizeTextBox.Text = "-1"
+            Form.UnzipButton.PerformClick()
+            Assert.StartsWith("Error encountered during operation:", Form.ResultsTextBox.Text)
         End Using
         Assert.Equal("top secret", File.ReadAllText(Path.Combine(Destination, "sub", "secret.txt")))
         Assert.Equal("plain text", File.ReadAllText(Path.Combine(Destination, "plain.txt")))
@@ -77,6 +82,30 @@ Public Class UnzipTests
         Assert.Equal(EvmeTro.bzError.berrFilesSkipped, Component.Unzip())
         Assert.Equal({EvmeTro.bzSkippingReason.bsrIncorrectPassword}, Reasons.ToArray())
         Assert.False(File.Exists(Path.Combine(Component.DestinationFolder, "a.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordDialogTakesTheTypedPasswordOnOkOnly()
+        Dim Source As String = NewFolder()
+        File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
+        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "enc.zip"), Source, "-P right")
+        Using Form As New DllUnzipForm
+            Form.Show()
+            Form.ZipFileNameTextBox.Text = ZipPath
+            For Each Ok As Boolean In {False, True}
+                Form.DestinationFolderTextBox.Text = NewFolder()
+                Form.PasswordTextBox.Text = "wrong"
+                ' The right password is typed, then the dialog is left by its close box or by OK.
+                Dim Shown As List(Of Form) = CloseWhenShown("Incorrect Password", Sub(Dialog)
+                                                                                      CType(Dialog, PasswordForm).PasswordTextBox.Text = "right"
+                                                                                      If Ok Then CType(Dialog, PasswordForm).OKPasswordButton.PerformClick()
+                                                                                  End Sub)
+                Form.UnzipButton.PerformClick()
+                Assert.Single(Shown)
+                Assert.Contains(If(Ok, "User re-entered password...", "User did not re-enter password..."), Form.ResultsTextBox.Text)
+                Assert.Equal(Ok, File.Exists(Path.Combine(Form.DestinationFolderTextBox.Text, "a.txt")))
+            Next
+        End Using
     End Sub
 
     <Fact>

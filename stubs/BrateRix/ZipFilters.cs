@@ -25,9 +25,9 @@ namespace BrateRixStub
 
         internal bool Passes(DateTime modified, long size, bzFileAttributes attributes)
         {
-            long min = Join(MinSizeHigh, MinSize), max = Join(MaxSizeHigh, MaxSize);
+            ulong min = (ulong)Join(MinSizeHigh, MinSize), max = (ulong)Join(MaxSizeHigh, MaxSize);
             return modified >= MinDate && modified <= MaxDate
-                && (min == 0 || size >= min) && (max == 0 || size <= max)
+                && (min == 0 || (ulong)size >= min) && (max == 0 || (ulong)size <= max)
                 && (attributes & RequiredAttributes) == RequiredAttributes
                 && (attributes & ExcludedAttributes) == 0;
         }

@@ -243,10 +243,12 @@ Namespace EvmeTro
         End Sub
         ''' <summary>
         ''' A String return is copied into managed memory, and the marshaller then frees the native
-        ''' buffer with CoTaskMemFree, or SysFreeString for BStr.
+        ''' buffer with CoTaskMemFree, or SysFreeString for BStr. The buffer of BsGetStringBuffer
+        ''' belongs to the string until BsDestroyString, so it comes back as a pointer to read with
+        ''' Marshal.PtrToStringUni.
         ''' </summary>
         <DllImport("BrateRix.dll", EntryPoint:="BsGetStringBuffer")>
-        Public Function BsGetStringBuffer(ByVal StringPtr As IntPtr) As <MarshalAs(UnmanagedType.LPWStr)> String
+        Public Function BsGetStringBuffer(ByVal StringPtr As IntPtr) As IntPtr
         End Function
         <DllImport("BrateRix.dll", EntryPoint:="BsConvertStringToLPWSTR")>
         Public Function BsConvertStringToLPWSTR(ByVal StringPtr As IntPtr) As <MarshalAs(UnmanagedType.LPWStr)> String

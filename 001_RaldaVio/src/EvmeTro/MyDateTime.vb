@@ -55,6 +55,7 @@ Public Class MyDateTime
             .Hour = inputDate.Hour
             .Minute = inputDate.Minute
             .Second = inputDate.Second
+            .Milliseconds = inputDate.Millisecond
         End With
         Return returnValue
     End Function
@@ -87,8 +88,9 @@ Public Class MyDateTime
         Dim win32filetime As System.Runtime.InteropServices.ComTypes.FILETIME
         Dim win32SystemTime As SYSTEMTIME = ToSystemTime(inputDate)
         ' The Kind of inputDate is never consulted. The fields are copied as they stand and no
-        ' time zone shift is applied.
-        SystemTimeToFileTime(win32SystemTime, win32filetime)
+        ' time zone shift is applied. A date the conversion refuses, such as one before 1601,
+        ' throws instead of giving a zero file time.
+        If Not SystemTimeToFileTime(win32SystemTime, win32filetime) Then Throw New ArgumentOutOfRangeException("inputDate")
         Dim unionValue As New ULARGE_INTEGER
         ' The two halves do not overlap, so their assignment order does not matter. QuadPart then
         ' reads both at once.

@@ -90,7 +90,7 @@ Module BrateRixModule
     End With
   End Function 'HiIntegerLoIntegerToULong
 
-  Public Sub ULongToHiIntegerLoInteger(ByVal Value As Long, ByRef ValueHigh As Integer, ByRef ValueLow As Integer)
+  Public Sub ULongToHiIntegerLoInteger(ByVal Value As ULong, ByRef ValueHigh As Integer, ByRef ValueLow As Integer)
     Dim HiIntLoIntULongUnionValue As New HiIntLoIntULongUnion
     With HiIntLoIntULongUnionValue
       .unsignedLong = Value

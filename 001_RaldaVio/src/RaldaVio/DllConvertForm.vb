@@ -47,7 +47,7 @@ Friend Class DllConvertForm
                                 ControlChars.NewLine & ControlChars.NewLine & "with this one?" & _
                                 ControlChars.NewLine & ControlChars.NewLine & "      Last Modified: " & CStr(eventArgs.LastModified) & _
                                 ControlChars.NewLine & "      Size:                 " & CStr(eventArgs.Size), _
-                                MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Replace File Dialog")
+                                MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Replace File Dialog")
 
         ' With only Yes and No buttons, any answer other than Yes refuses the replace.
         If DialogResult = MsgBoxResult.Yes Then
@@ -115,7 +115,13 @@ Friend Class DllConvertForm
         BrateRix1.SfxRunAfter = SfxRunAfterTextBox.Text
         BrateRix1.SfxRequireAdmin = SfxRequireAdminCheckBox.Checked
         ' Above 0, the zip written from a self-extractor is split into volumes of this many bytes.
-        BrateRix1.SplitSize = CULng(SplitSizeTextBox.Text)
+        ' Text that is no unsigned number is logged, and nothing is converted.
+        Try
+            BrateRix1.SplitSize = CULng(SplitSizeTextBox.Text)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            ResultsTextBox.Text = ResultsTextBox.Text + "Error encountered during operation: " + ex.Message
+            Exit Sub
+        End Try
 
         If ConversionTypeComboBox.SelectedIndex = 0 Then 'Zip to Sfx
             ErrorCode = BrateRix1.Convert(EvmeTro.bzConversionType.bctZipToSfx)

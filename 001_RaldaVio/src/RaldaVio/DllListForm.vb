@@ -62,13 +62,18 @@ Friend Class DllListForm
     BrateRix1.FilesToExclude.Clear()
 
     ' build the filters
-    BrateRix1.Filters.MinDate = CDate(MinDateTextBox.Text)
-    ' The TextChanged handlers put a default back into any emptied box, so these conversions never
-    ' see empty text. The text still has to parse as a date or an unsigned number in the current
-    ' culture.
-    BrateRix1.Filters.MaxDate = CDate(MaxDateTextBox.Text)
-    BrateRix1.Filters.MinSize = CULng(MinSizeTextBox.Text)
-    BrateRix1.Filters.MaxSize = CULng(MaxSizeTextBox.Text)
+    Try
+      BrateRix1.Filters.MinDate = CDate(MinDateTextBox.Text)
+      ' The TextChanged handlers put a default back into any emptied box, so these conversions never
+      ' see empty text. Text that is no date or no unsigned number in the current culture is
+      ' reported, and nothing is listed.
+      BrateRix1.Filters.MaxDate = CDate(MaxDateTextBox.Text)
+      BrateRix1.Filters.MinSize = CULng(MinSizeTextBox.Text)
+      BrateRix1.Filters.MaxSize = CULng(MaxSizeTextBox.Text)
+    Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+      MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+      Exit Sub
+    End Try
 
     BrateRix1.Filters.RequiredAttributes = BrateRixModule.StringToAttributes(RequiredAttributesTextBox.Text)
     BrateRix1.Filters.ExcludedAttributes = BrateRixModule.StringToAttributes(ExcludedAttributesTextBox.Text)

@@ -44,7 +44,7 @@ Partial Friend Class DllRepairForm
                        "      Size:                " & e.OrigSize & ControlChars.CrLf & ControlChars.CrLf & _
                        "with this one?" & ControlChars.CrLf & ControlChars.CrLf & _
                        "      Last Modified: " & e.LastModified & ControlChars.CrLf & _
-                       "      Size:                 " & e.Size, MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Replace File Dialog")
+                       "      Size:                 " & e.Size, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Replace File Dialog")
         ' Any answer other than Yes counts as No, and ReplaceFile is set explicitly either way.
         If ans = MsgBoxResult.Yes Then
             ResultsTextBox.Text = ResultsTextBox.Text & "Yes" & ControlChars.CrLf

@@ -57,7 +57,7 @@ Friend Class DllUnzipForm
                             "      Size:                " & CStr(e.OrigSize) & vbNewLine & vbNewLine & _
                             "with this one?" & vbNewLine & vbNewLine & _
                             "      Last Modified: " & CStr(e.LastModified) & vbNewLine & _
-                            "      Size:                 " & CStr(e.Size), vbYesNo Or vbCritical Or vbQuestion, "Replace File Dialog")
+                            "      Size:                 " & CStr(e.Size), vbYesNo Or vbQuestion, "Replace File Dialog")
 
         ' Any answer but Yes keeps the existing file.
         If Response = vbYes Then
@@ -157,11 +157,16 @@ Friend Class DllUnzipForm
         BrateRix1.Filters.ExcludeNotExisting = ExcludeNotExistingCheckBox.CheckState
         ' CDate and CULng throw on text that does not parse, and CULng also throws on a negative
         ' number. The TextChanged handlers only stop the boxes from being empty, so other bad text
-        ' still throws here.
-        BrateRix1.Filters.MinDate = CDate(MinDateTextBox.Text)
-        BrateRix1.Filters.MaxDate = CDate(MaxDateTextBox.Text)
-        BrateRix1.Filters.MinSize = CULng(MinSizeTextBox.Text)
-        BrateRix1.Filters.MaxSize = CULng(MaxSizeTextBox.Text)
+        ' is logged here and nothing is unzipped.
+        Try
+            BrateRix1.Filters.MinDate = CDate(MinDateTextBox.Text)
+            BrateRix1.Filters.MaxDate = CDate(MaxDateTextBox.Text)
+            BrateRix1.Filters.MinSize = CULng(MinSizeTextBox.Text)
+            BrateRix1.Filters.MaxSize = CULng(MaxSizeTextBox.Text)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            ResultsTextBox.Text = ResultsTextBox.Text & "Error encountered during operation: " & ex.Message
+            Exit Sub
+        End Try
         BrateRix1.Filters.RequiredAttributes = StringToAttributes(RequiredAttributesTextBox.Text)
         BrateRix1.Filters.ExcludedAttributes = StringToAttributes(ExcludedAttributesTextBox.Text)
 

@@ -16,8 +16,9 @@ Friend Class PasswordForm
         PasswordTextBox.Text = ""
 		Cancelled = False
 		
-		' Hide ends the modal wait and keeps the form alive for the next call.
-		Me.ShowDialog
+		' Hide ends the modal wait and keeps the form alive for the next call. Only OK gives the
+		' result OK: the close box, like Cancel, cancels.
+		If Me.ShowDialog <> System.Windows.Forms.DialogResult.OK Then CancelButton_Click(Me, System.EventArgs.Empty)
 		
 		ShowPasswordDialog = PasswordTextBox.Text
 
@@ -34,6 +35,7 @@ Friend Class PasswordForm
 	Private Sub OKButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OKPasswordButton.Click
 
         Me.Hide
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
     End Sub
 	
