@@ -34,7 +34,7 @@ Namespace RaldaVio
     Public WithEvents BrowseZipFileNameButton As System.Windows.Forms.Button
     Public WithEvents ZipFileNameTextBox As System.Windows.Forms.TextBox
     Public WithEvents ConversionTypeLabel As System.Windows.Forms.Label
-    Public WithEvents SfXFileNameLabel As System.Windows.Forms.Label
+    Public WithEvents SfxFileNameLabel As System.Windows.Forms.Label
     Public WithEvents ZipFileNameLabel As System.Windows.Forms.Label
     Public WithEvents BasicGroupBox As System.Windows.Forms.GroupBox
     Public WithEvents ResultsTextBox As System.Windows.Forms.TextBox
@@ -68,14 +68,14 @@ Namespace RaldaVio
         Me.BrowseZipFileNameButton = New System.Windows.Forms.Button
         Me.ZipFileNameTextBox = New System.Windows.Forms.TextBox
         Me.ConversionTypeLabel = New System.Windows.Forms.Label
-        Me.SfXFileNameLabel = New System.Windows.Forms.Label
+        Me.SfxFileNameLabel = New System.Windows.Forms.Label
         Me.ZipFileNameLabel = New System.Windows.Forms.Label
         Me.ResultsGroupBox = New System.Windows.Forms.GroupBox
         Me.ResultsTextBox = New System.Windows.Forms.TextBox
         Me.TitleLabel = New System.Windows.Forms.Label
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.MultiVolumeOptionsGroupBox = New System.Windows.Forms.GroupBox
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.SplitSizeLabel = New System.Windows.Forms.Label
         Me.SplitSizeTextBox = New System.Windows.Forms.TextBox
         Me.SfxOptionsGroupBox.SuspendLayout()
         Me.BasicGroupBox.SuspendLayout()
@@ -284,7 +284,7 @@ Namespace RaldaVio
         Me.BasicGroupBox.Controls.Add(Me.BrowseZipFileNameButton)
         Me.BasicGroupBox.Controls.Add(Me.ZipFileNameTextBox)
         Me.BasicGroupBox.Controls.Add(Me.ConversionTypeLabel)
-        Me.BasicGroupBox.Controls.Add(Me.SfXFileNameLabel)
+        Me.BasicGroupBox.Controls.Add(Me.SfxFileNameLabel)
         Me.BasicGroupBox.Controls.Add(Me.ZipFileNameLabel)
         Me.BasicGroupBox.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BasicGroupBox.ForeColor = System.Drawing.SystemColors.ControlText
@@ -379,18 +379,18 @@ Namespace RaldaVio
         Me.ConversionTypeLabel.TabIndex = 9
         Me.ConversionTypeLabel.Text = "Conversion:"
         '
-        'SfXFileNameLabel
+        'SfxFileNameLabel
         '
-        Me.SfXFileNameLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.SfXFileNameLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SfXFileNameLabel.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SfXFileNameLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SfXFileNameLabel.Location = New System.Drawing.Point(8, 90)
-        Me.SfXFileNameLabel.Name = "SfXFileNameLabel"
-        Me.SfXFileNameLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SfXFileNameLabel.Size = New System.Drawing.Size(81, 17)
-        Me.SfXFileNameLabel.TabIndex = 6
-        Me.SfXFileNameLabel.Text = "SFX Filename:"
+        Me.SfxFileNameLabel.BackColor = System.Drawing.SystemColors.Control
+        Me.SfxFileNameLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SfxFileNameLabel.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SfxFileNameLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SfxFileNameLabel.Location = New System.Drawing.Point(8, 90)
+        Me.SfxFileNameLabel.Name = "SfxFileNameLabel"
+        Me.SfxFileNameLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SfxFileNameLabel.Size = New System.Drawing.Size(81, 17)
+        Me.SfxFileNameLabel.TabIndex = 6
+        Me.SfxFileNameLabel.Text = "SFX Filename:"
         '
         'ZipFileNameLabel
         '
@@ -451,7 +451,7 @@ Namespace RaldaVio
         'MultiVolumeOptionsGroupBox
         '
         Me.MultiVolumeOptionsGroupBox.BackColor = System.Drawing.SystemColors.Control
-        Me.MultiVolumeOptionsGroupBox.Controls.Add(Me.Label1)
+        Me.MultiVolumeOptionsGroupBox.Controls.Add(Me.SplitSizeLabel)
         Me.MultiVolumeOptionsGroupBox.Controls.Add(Me.SplitSizeTextBox)
         Me.MultiVolumeOptionsGroupBox.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MultiVolumeOptionsGroupBox.ForeColor = System.Drawing.SystemColors.ControlText
@@ -463,18 +463,18 @@ Namespace RaldaVio
         Me.MultiVolumeOptionsGroupBox.TabStop = False
         Me.MultiVolumeOptionsGroupBox.Text = "Multi Volume Options"
         '
-        'Label1
+        'SplitSizeLabel
         '
-        Me.Label1.BackColor = System.Drawing.SystemColors.Control
-        Me.Label1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Label1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Label1.Location = New System.Drawing.Point(8, 22)
-        Me.Label1.Name = "Label1"
-        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label1.Size = New System.Drawing.Size(58, 17)
-        Me.Label1.TabIndex = 24
-        Me.Label1.Text = "Split Size:"
+        Me.SplitSizeLabel.BackColor = System.Drawing.SystemColors.Control
+        Me.SplitSizeLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SplitSizeLabel.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SplitSizeLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SplitSizeLabel.Location = New System.Drawing.Point(8, 22)
+        Me.SplitSizeLabel.Name = "SplitSizeLabel"
+        Me.SplitSizeLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SplitSizeLabel.Size = New System.Drawing.Size(58, 17)
+        Me.SplitSizeLabel.TabIndex = 24
+        Me.SplitSizeLabel.Text = "Split Size:"
         '
         'SplitSizeTextBox
         '
@@ -525,7 +525,7 @@ Namespace RaldaVio
     End Sub
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Public WithEvents MultiVolumeOptionsGroupBox As System.Windows.Forms.GroupBox
-    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents SplitSizeLabel As System.Windows.Forms.Label
     Public WithEvents SplitSizeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SfxRequireAdminCheckBox As CheckBox
 End Class

@@ -175,7 +175,7 @@ Friend Class DllConvertForm
             ZipFileNameTextBox.Location = New Point(88, 55)
             BrowseZipFileNameButton.Location = New Point(504, 55)
             ' - Move Sfx controls down.
-            SfXFileNameLabel.Location = New Point(8, 89)
+            SfxFileNameLabel.Location = New Point(8, 89)
             SfxFileNameTextBox.Location = New Point(88, 87)
             BrowseSfxFileNameButton.Location = New Point(504, 87)
         Else 'Sfx to Zip
@@ -184,7 +184,7 @@ Friend Class DllConvertForm
             ZipFileNameTextBox.Location = New Point(88, 87)
             BrowseZipFileNameButton.Location = New Point(504, 87)
             ' - Move Sfx controls up.
-            SfXFileNameLabel.Location = New Point(8, 57)
+            SfxFileNameLabel.Location = New Point(8, 57)
             SfxFileNameTextBox.Location = New Point(88, 55)
             BrowseSfxFileNameButton.Location = New Point(504, 55)
         End If
