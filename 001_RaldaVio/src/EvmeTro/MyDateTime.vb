@@ -73,10 +73,9 @@ Public Class MyDateTime
         ' FILETIME keeps its halves as signed Int32, so the bits are reinterpreted instead of
         ' converted. A plain CInt would overflow from &H80000000 upwards.
         win32filetime.dwLowDateTime = CastUInt32ToInt32(unionValue.LowPart)
-        win32filetime.dwHighDateTime = CastUInt32ToInt32(CType(unionValue.HighPart, UInteger))
-        Dim retVal As Boolean
+        win32filetime.dwHighDateTime = unionValue.HighPart
         Dim w32SystemTime As SYSTEMTIME
-        retVal = FileTimeToSystemTime(win32filetime, w32SystemTime)
+        FileTimeToSystemTime(win32filetime, w32SystemTime)
         Return MyDateTime.FromSystemTime(w32SystemTime)
     End Function
 
@@ -94,7 +93,7 @@ Public Class MyDateTime
         Dim unionValue As New ULARGE_INTEGER
         ' The two halves do not overlap, so their assignment order does not matter. QuadPart then
         ' reads both at once.
-        unionValue.HighPart = CType(CastInt32ToUInt32(win32filetime.dwHighDateTime), Integer)
+        unionValue.HighPart = win32filetime.dwHighDateTime
         unionValue.LowPart = CastInt32ToUInt32(win32filetime.dwLowDateTime)
         Return unionValue.QuadPart
     End Function

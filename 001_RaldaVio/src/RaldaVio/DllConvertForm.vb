@@ -37,11 +37,11 @@ Friend Class DllConvertForm
 
     Private Sub BrateRix1_ReplacingFile(ByVal eventSender As Object, ByVal eventArgs As EvmeTro.BrateRix_ReplacingFileEventArgs) Handles BrateRix1.ReplacingFile
 
-        Dim DialogResult As Short
+        Dim Response As Short
 
         ResultsTextBox.Text = ResultsTextBox.Text & "ReplacingFile: " & eventArgs.FileName & "... "
 
-        DialogResult = MsgBox("Do you want to replace the existing file " & eventArgs.FileName & _
+        Response = MsgBox("Do you want to replace the existing file " & eventArgs.FileName & _
                                 ControlChars.NewLine & ControlChars.NewLine & "      Last Modified: " & CStr(eventArgs.OrigLastModified) & _
                                 ControlChars.NewLine & "      Size:                " & CStr(eventArgs.OrigSize) & _
                                 ControlChars.NewLine & ControlChars.NewLine & "with this one?" & _
@@ -50,7 +50,7 @@ Friend Class DllConvertForm
                                 MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Replace File Dialog")
 
         ' With only Yes and No buttons, any answer other than Yes refuses the replace.
-        If DialogResult = MsgBoxResult.Yes Then
+        If Response = MsgBoxResult.Yes Then
             ResultsTextBox.Text = ResultsTextBox.Text + "Yes" + ControlChars.NewLine
             eventArgs.ReplaceFile = True
         Else

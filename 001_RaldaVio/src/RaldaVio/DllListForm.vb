@@ -93,8 +93,7 @@ Friend Class DllListForm
 
     ' handle error, if any
     If theError <> bzError.berrSuccess Then
-      ' The error code is passed as an unsigned integer to look up its text.
-      MsgBox(EvmeTro.BrateRix.GetDescription(bzValueType.bvtError, CUInt(theError)), MsgBoxStyle.Exclamation, "Error")
+      MsgBox(EvmeTro.BrateRix.GetDescription(bzValueType.bvtError, theError), MsgBoxStyle.Exclamation, "Error")
     End If
   End Sub
 

@@ -11,9 +11,7 @@ Partial Friend Class DllRepairForm
     Private WithEvents BrateRix1 As New EvmeTro.BrateRix
 
     Private Sub BrateRix1_FileProgress(ByVal eventSender As System.Object, ByVal eventArgs As EvmeTro.BrateRix_FileProgressEventArgs) Handles BrateRix1.FileProgress
-        ' If the percentage is fractional, CInt rounds to the nearest whole number with ties to
-        ' even, so 42.5 shows as 42.
-        ResultsTextBox.Text = ResultsTextBox.Text & "FileProgress: " & eventArgs.FileName & " - " & CInt(eventArgs.FilePercentage) & "% (" & eventArgs.FileProcessedBytes & " / " & eventArgs.FileUncompressedSize & ")..." & ControlChars.CrLf
+        ResultsTextBox.Text = ResultsTextBox.Text & "FileProgress: " & eventArgs.FileName & " - " & eventArgs.FilePercentage & "% (" & eventArgs.FileProcessedBytes & " / " & eventArgs.FileUncompressedSize & ")..." & ControlChars.CrLf
     End Sub
 
     Private Sub BrateRix1_ProvideDisk(ByVal sender As Object, ByVal e As EvmeTro.BrateRix_ProvideDiskEventArgs) Handles BrateRix1.ProvideDisk
@@ -56,13 +54,11 @@ Partial Friend Class DllRepairForm
     End Sub
 
     Private Sub BrateRix1_SkippingFile(ByVal eventSender As System.Object, ByVal eventArgs As EvmeTro.BrateRix_SkippingFileEventArgs) Handles BrateRix1.SkippingFile
-        ' GetDescription takes the code as UInteger, so the enum value is converted before the
-        ' lookup.
-        ResultsTextBox.Text = ResultsTextBox.Text & "SkippingFile: " & eventArgs.FileName & " - " & GetDescription(bzValueType.bvtSkippingReason, CType(eventArgs.SkippingReason, UInteger)) & ControlChars.CrLf
+        ResultsTextBox.Text = ResultsTextBox.Text & "SkippingFile: " & eventArgs.FileName & " - " & GetDescription(bzValueType.bvtSkippingReason, eventArgs.SkippingReason) & ControlChars.CrLf
     End Sub
 
     Private Sub BrateRix1_Warning(ByVal eventSender As System.Object, ByVal eventArgs As EvmeTro.BrateRix_WarningEventArgs) Handles BrateRix1.Warning
-        ResultsTextBox.Text = ResultsTextBox.Text & "Warning: " & eventArgs.FileName & " - " & GetDescription(bzValueType.bvtWarning, CType(eventArgs.WarningCode, UInteger)) & ControlChars.CrLf
+        ResultsTextBox.Text = ResultsTextBox.Text & "Warning: " & eventArgs.FileName & " - " & GetDescription(bzValueType.bvtWarning, eventArgs.WarningCode) & ControlChars.CrLf
     End Sub
 
     Private Sub BrowseZipFileButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BrowseZipFileButton.Click
@@ -92,7 +88,7 @@ Partial Friend Class DllRepairForm
         Dim res As bzError = BrateRix1.RepairZip
 
         If res <> bzError.berrSuccess Then
-            ResultsTextBox.Text = ResultsTextBox.Text & "Error encountered during operation: " & GetDescription(bzValueType.bvtError, CType(res, UInteger))
+            ResultsTextBox.Text = ResultsTextBox.Text & "Error encountered during operation: " & GetDescription(bzValueType.bvtError, res)
         Else
             ResultsTextBox.Text = ResultsTextBox.Text & "Operation completed successfully!"
         End If

@@ -77,7 +77,7 @@ Friend Class DllUnzipForm
                 & "SkippingFile: " _
                 & eventArgs.FileName _
                 & " - " _
-                & CStr(EvmeTro.BrateRix.GetDescription(bzValueType.bvtSkippingReason, eventArgs.SkippingReason)) _
+                & EvmeTro.BrateRix.GetDescription(bzValueType.bvtSkippingReason, eventArgs.SkippingReason) _
                 & vbNewLine
     End Sub
 
@@ -86,7 +86,7 @@ Friend Class DllUnzipForm
                 & "Warning: " _
                 & eventArgs.FileName _
                 & " - " _
-                & CStr(EvmeTro.BrateRix.GetDescription(bzValueType.bvtWarning, eventArgs.WarningCode)) _
+                & EvmeTro.BrateRix.GetDescription(bzValueType.bvtWarning, eventArgs.WarningCode) _
                 & vbNewLine
     End Sub
 
