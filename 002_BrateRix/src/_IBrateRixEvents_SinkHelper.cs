@@ -67,11 +67,11 @@ namespace BrateRix
             this.m_OperationCompletedDelegate = null;
         }
 
-        public void ListingFile(string pszFilter, string FileName, bzCompressionMethod CModethod, int DSize, int CompRatio, int PackedSize, int CheckSum, short GenVersion, int CRC32, DateTime DT, DateTime Dt, DateTime dt, bzFileAttributes FileAttrib, bzEncryptionMethod CryptMethod, int FilePos)
+        public void ListingFile(string sFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, int lDiskNumber)
         {
             if (this.m_ListingFileDelegate != null)
             {
-                this.m_ListingFileDelegate(pszFilter, FileName, CModethod, DSize, CompRatio, PackedSize, CheckSum, GenVersion, CRC32, DT, Dt, dt, FileAttrib, CryptMethod, FilePos);
+                this.m_ListingFileDelegate(sFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, lDiskNumber);
                 return;
             }
         }
@@ -79,113 +79,113 @@ namespace BrateRix
         /// <summary>
         /// The ref parameters let a handler rewrite the destination, name, method, dates,
         /// attributes, encryption and password before the file is zipped. If no handler is set,
-        /// pContinue and every other ref value go back to the component exactly as they arrived.
+        /// bSkipFile and every other ref value go back to the component exactly as they arrived.
         /// </summary>
-        public void ZippingFile(ref string pszDistFile, bzDataMedium iDataMedium, string szAddFileSpec, ref string pszFileName, ref bzCompressionMethod pCModethod, int DSize, int FSize, ref DateTime DateAccessed, ref DateTime DateCreated, ref DateTime DateModified, ref bzFileAttributes FileAttributes, ref bzEncryptionMethod pCryptMethod, ref string pszPassword, int hContext, ref bool pContinue)
+        public void ZippingFile(ref string sFileName, bzDataMedium bdmSourceMedium, string sSourceFileName, ref string sComment, ref bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, ref DateTime dtLastModified, ref DateTime dtLastAccessed, ref DateTime dtCreated, ref bzFileAttributes bfaAttributes, ref bzEncryptionMethod bemEncryptionMethod, ref string sPassword, int lDiskNumber, ref bool bSkipFile)
         {
             if (this.m_ZippingFileDelegate != null)
             {
                 // The handler receives the caller's ref slots directly, so any value it assigns is
                 // what the component reads after this call returns.
-                this.m_ZippingFileDelegate(ref pszDistFile, iDataMedium, szAddFileSpec, ref pszFileName, ref pCModethod, DSize, FSize, ref DateAccessed, ref DateCreated, ref DateModified, ref FileAttributes, ref pCryptMethod, ref pszPassword, hContext, ref pContinue);
+                this.m_ZippingFileDelegate(ref sFileName, bdmSourceMedium, sSourceFileName, ref sComment, ref bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, ref dtLastModified, ref dtLastAccessed, ref dtCreated, ref bfaAttributes, ref bemEncryptionMethod, ref sPassword, lDiskNumber, ref bSkipFile);
                 return;
             }
         }
 
         /// <summary>
-        /// A handler may redirect the output medium or file name and supply a password. Clearing
-        /// pContinue is the handler's way to decline the file; the value it is left with is passed
+        /// A handler may redirect the output medium or file name and supply a password. Setting
+        /// bSkipFile is the handler's way to decline the file; the value it is left with is passed
         /// back to the component.
         /// </summary>
-        public void UnzippingFile(string szFilename, ref bzDataMedium pDataMedium, ref string pFileName, string szDistPath, bzCompressionMethod eCMethod, int DSize, int FSize, int PackedSize, int CheckSum, short GenVersion, int CRC32, ref DateTime DateAccessed, ref DateTime DateCreated, ref DateTime DateModified, ref bzFileAttributes pdwAttrib, bzEncryptionMethod eCMode, ref string pszPassword, int hContext, ref bool pContinue)
+        public void UnzippingFile(string sFileName, ref bzDataMedium bdmDestinationMedium, ref string sDestinationFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, ref DateTime dtLastModified, ref DateTime dtLastAccessed, ref DateTime dtCreated, ref bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, ref string sPassword, int lDiskNumber, ref bool bSkipFile)
         {
             if (this.m_UnzippingFileDelegate != null)
             {
-                this.m_UnzippingFileDelegate(szFilename, ref pDataMedium, ref pFileName, szDistPath, eCMethod, DSize, FSize, PackedSize, CheckSum, GenVersion, CRC32, ref DateAccessed, ref DateCreated, ref DateModified, ref pdwAttrib, eCMode, ref pszPassword, hContext, ref pContinue);
+                this.m_UnzippingFileDelegate(sFileName, ref bdmDestinationMedium, ref sDestinationFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, ref dtLastModified, ref dtLastAccessed, ref dtCreated, ref bfaAttributes, bemEncryptionMethod, ref sPassword, lDiskNumber, ref bSkipFile);
                 return;
             }
         }
 
-        public void DeletingFile(string szFilename, string FileName, bzCompressionMethod CModethod, int Dsize, int PSize, int CompRatio, int CheckSum, short GenVersion, int checksum, DateTime t1, DateTime t2, DateTime t3, bzFileAttributes FileAttrib, bzEncryptionMethod CryptMethod, ref bool pContinue)
+        public void DeletingFile(string sFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, ref bool bSkipFile)
         {
             if (this.m_DeletingFileDelegate != null)
             {
-                this.m_DeletingFileDelegate(szFilename, FileName, CModethod, Dsize, PSize, CompRatio, CheckSum, GenVersion, checksum, t1, t2, t3, FileAttrib, CryptMethod, ref pContinue);
+                this.m_DeletingFileDelegate(sFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, ref bSkipFile);
                 return;
             }
         }
 
-        public void TestingFile(string szFilename, string FileName, bzCompressionMethod CModethod, int DSize, int PackedSize, int CompRatio, int CheckSum, short GenVersion, int CRC32, DateTime DT, DateTime Dt, DateTime dt, bzFileAttributes FileAttrib, bzEncryptionMethod CryptMethod, ref string pszPassword, int hContext)
+        public void TestingFile(string sFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, ref string sPassword, int lDiskNumber)
         {
             if (this.m_TestingFileDelegate != null)
             {
-                this.m_TestingFileDelegate(szFilename, FileName, CModethod, DSize, PackedSize, CompRatio, CheckSum, GenVersion, CRC32, DT, Dt, dt, FileAttrib, CryptMethod, ref pszPassword, hContext);
+                this.m_TestingFileDelegate(sFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, ref sPassword, lDiskNumber);
                 return;
             }
         }
 
-        public void RepairingFile(string szFilename, string FileName, bzCompressionMethod CModethod, int DSize, int PackedSize, int CompRatio, int CheckSum, short GenVersion, int CRC32, DateTime DT, DateTime Dt, DateTime dt, bzFileAttributes FileAttrib, bzEncryptionMethod CryptMethod, int hContext)
+        public void RepairingFile(string sFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, int lDiskNumber)
         {
             if (this.m_RepairingFileDelegate != null)
             {
-                this.m_RepairingFileDelegate(szFilename, FileName, CModethod, DSize, PackedSize, CompRatio, CheckSum, GenVersion, CRC32, DT, Dt, dt, FileAttrib, CryptMethod, hContext);
+                this.m_RepairingFileDelegate(sFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, lDiskNumber);
                 return;
             }
         }
 
-        public void SkippingFile(string szFilename, bzDataMedium iDataMedium, string szMissingFile, string szBadFile, bzCompressionMethod eCMethod, int DSize, int PackedSize, int CheckSum, int CompRatio, short GenVersion, int CRC32, DateTime DateAccessed, DateTime DateCreated, DateTime DateModified, bzFileAttributes FileAttributes, bzEncryptionMethod eCMode, int hContext, bzSkippingReason reason)
+        public void SkippingFile(string sFileName, bzDataMedium bdmExternalMedium, string sExternalFileName, string sComment, bzCompressionMethod bcmCompressionMethod, int lUncompressedSizeHigh, int lUncompressedSizeLow, int lCompressedSizeHigh, int lCompressedSizeLow, short nCompressionFactor, int lCRC32, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, bzEncryptionMethod bemEncryptionMethod, int lDiskNumber, bzSkippingReason bsrSkippingReason)
         {
             if (this.m_SkippingFileDelegate != null)
             {
-                this.m_SkippingFileDelegate(szFilename, iDataMedium, szMissingFile, szBadFile, eCMethod, DSize, PackedSize, CheckSum, CompRatio, GenVersion, CRC32, DateAccessed, DateCreated, DateModified, FileAttributes, eCMode, hContext, reason);
+                this.m_SkippingFileDelegate(sFileName, bdmExternalMedium, sExternalFileName, sComment, bcmCompressionMethod, lUncompressedSizeHigh, lUncompressedSizeLow, lCompressedSizeHigh, lCompressedSizeLow, nCompressionFactor, lCRC32, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, bemEncryptionMethod, lDiskNumber, bsrSkippingReason);
                 return;
             }
         }
 
         /// <summary>
-        /// The D-prefixed and P-prefixed groups describe two versions of the same file. The handler
-        /// decides through pContinue whether the replacement goes ahead.
+        /// The plain and the Orig-prefixed groups describe two versions of the same file. The
+        /// handler decides through bReplaceFile whether the replacement goes ahead.
         /// </summary>
-        public void ReplacingFile(string szFilename, string FileName, int DSize, int DCheckSum, DateTime DT1, DateTime DT2, DateTime DT3, bzFileAttributes FileAttrib, int PSize, int PCheckSum, DateTime PT1, DateTime PT2, DateTime PT3, bzFileAttributes PFileAttrib, ref bool pContinue)
+        public void ReplacingFile(string sFileName, string sComment, int lSizeHigh, int lSizeLow, DateTime dtLastModified, DateTime dtLastAccessed, DateTime dtCreated, bzFileAttributes bfaAttributes, int lOrigSizeHigh, int lOrigSizeLow, DateTime dtOrigLastModified, DateTime dtOrigLastAccessed, DateTime dtOrigCreated, bzFileAttributes bfaOrigAttributes, ref bool bReplaceFile)
         {
             if (this.m_ReplacingFileDelegate != null)
             {
-                this.m_ReplacingFileDelegate(szFilename, FileName, DSize, DCheckSum, DT1, DT2, DT3, FileAttrib, PSize, PCheckSum, PT1, PT2, PT3, PFileAttrib, ref pContinue);
+                this.m_ReplacingFileDelegate(sFileName, sComment, lSizeHigh, lSizeLow, dtLastModified, dtLastAccessed, dtCreated, bfaAttributes, lOrigSizeHigh, lOrigSizeLow, dtOrigLastModified, dtOrigLastAccessed, dtOrigCreated, bfaOrigAttributes, ref bReplaceFile);
                 return;
             }
         }
 
         /// <summary>
-        /// Sizes arrive split into separate _B, _KB and _E integers rather than as one number. They
-        /// are forwarded as they are, with no recombining here.
+        /// Sizes arrive split into High and Low integers rather than as one number. They are
+        /// forwarded as they are, with no recombining here.
         /// </summary>
-        public void FileProgress(string szFilename, int Apparent_B, int Apparent_KB, int Apparent_E, int Physical_B, int Physical_KB, int Physical_E, short PercentCompleted, int Physical_TB, int Physical_TKB, int Physical_TE, int Apparent_TB, int Apparent_TKB, int Apparent_TE, short TotalPercentCompleted, int hContext)
+        public void FileProgress(string sFileName, int lFileUncompressedSizeHigh, int lFileUncompressedSizeLow, int lFileCompressedSizeHigh, int lFileCompressedSizeLow, int lFileProcessedBytesHigh, int lFileProcessedBytesLow, short nFilePercentage, int lOperationProcessedBytesHigh, int lOperationProcessedBytesLow, int lOperationSkippedBytesHigh, int lOperationSkippedBytesLow, int lOperationTotalBytesHigh, int lOperationTotalBytesLow, short nOperationPercentage, int lNewProcessedBytes)
         {
             if (this.m_FileProgressDelegate != null)
             {
-                this.m_FileProgressDelegate(szFilename, Apparent_B, Apparent_KB, Apparent_E, Physical_B, Physical_KB, Physical_E, PercentCompleted, Physical_TB, Physical_TKB, Physical_TE, Apparent_TB, Apparent_TKB, Apparent_TE, TotalPercentCompleted, hContext);
+                this.m_FileProgressDelegate(sFileName, lFileUncompressedSizeHigh, lFileUncompressedSizeLow, lFileCompressedSizeHigh, lFileCompressedSizeLow, lFileProcessedBytesHigh, lFileProcessedBytesLow, nFilePercentage, lOperationProcessedBytesHigh, lOperationProcessedBytesLow, lOperationSkippedBytesHigh, lOperationSkippedBytesLow, lOperationTotalBytesHigh, lOperationTotalBytesLow, nOperationPercentage, lNewProcessedBytes);
                 return;
             }
         }
 
         /// <summary>
-        /// The handler can put a new password in pszPassword and use pContinue to signal whether to
-        /// retry. With no handler, both values return unchanged.
+        /// The handler can put a new password in sPassword and use bCancel to give up. With no
+        /// handler, both values return unchanged.
         /// </summary>
-        public void IncorrectPassword(string szFilename, ref string pszPassword, ref bool pContinue)
+        public void IncorrectPassword(string sFileName, ref string sPassword, ref bool bCancel)
         {
             if (this.m_IncorrectPasswordDelegate != null)
             {
-                this.m_IncorrectPasswordDelegate(szFilename, ref pszPassword, ref pContinue);
+                this.m_IncorrectPasswordDelegate(sFileName, ref sPassword, ref bCancel);
                 return;
             }
         }
 
-        public void Warning(string szFileName, bzWarning warning)
+        public void Warning(string sFileName, bzWarning bwrWarningCode)
         {
             if (this.m_WarningDelegate != null)
             {
-                this.m_WarningDelegate(szFileName, warning);
+                this.m_WarningDelegate(sFileName, bwrWarningCode);
                 return;
             }
         }
@@ -195,68 +195,68 @@ namespace BrateRix
         /// attributes. Because these are all ref parameters, whatever the handler leaves in them is
         /// what the component sees.
         /// </summary>
-        public void RetrievingMemoryFile(ref string pszFileName, ref int pDSize, ref int pFSize, ref DateTime DateAccessed, ref DateTime DateCreated, ref DateTime DateModified, ref bzFileAttributes FileAttributes, ref bool pContinue)
+        public void RetrievingMemoryFile(ref string sFileName, ref int lUncompressedSizeHigh, ref int lUncompressedSizeLow, ref DateTime dtLastModified, ref DateTime dtLastAccessed, ref DateTime dtCreated, ref bzFileAttributes bfaAttributes, ref bool bFileProvided)
         {
             if (this.m_RetrievingMemoryFileDelegate != null)
             {
-                this.m_RetrievingMemoryFileDelegate(ref pszFileName, ref pDSize, ref pFSize, ref DateAccessed, ref DateCreated, ref DateModified, ref FileAttributes, ref pContinue);
+                this.m_RetrievingMemoryFileDelegate(ref sFileName, ref lUncompressedSizeHigh, ref lUncompressedSizeLow, ref dtLastModified, ref dtLastAccessed, ref dtCreated, ref bfaAttributes, ref bFileProvided);
                 return;
             }
         }
 
         /// <summary>
-        /// pBuffer is an object passed by ref, so the handler hands over the buffer by assigning
+        /// vaData is an object passed by ref, so the handler hands over the buffer by assigning
         /// it. Its type is not checked here.
         /// </summary>
-        public void RetrievingBuffer(string pszFileName, int CommittedFileSize, ref object pBuffer, ref bool pContinue)
+        public void RetrievingBuffer(string sFileName, int lFilePart, ref object vaData, ref bool bEndOfData)
         {
             if (this.m_RetrievingBufferDelegate != null)
             {
-                this.m_RetrievingBufferDelegate(pszFileName, CommittedFileSize, ref pBuffer, ref pContinue);
+                this.m_RetrievingBufferDelegate(sFileName, lFilePart, ref vaData, ref bEndOfData);
                 return;
             }
         }
 
         /// <summary>
-        /// bTransient is forwarded untouched. Whether the buffer may be kept after the call depends
-        /// on the handler and the component, not on this method.
+        /// vaData holds one part of the data, numbered by lFilePart, and bEndOfData marks the last
+        /// part. Both are forwarded untouched.
         /// </summary>
-        public void ReturningBuffer(string pszFileName, int DSize, ref object pBuffer, bool bTransient)
+        public void ReturningBuffer(string sFileName, int lFilePart, ref object vaData, bool bEndOfData)
         {
             if (this.m_ReturningBufferDelegate != null)
             {
-                this.m_ReturningBufferDelegate(pszFileName, DSize, ref pBuffer, bTransient);
+                this.m_ReturningBufferDelegate(sFileName, lFilePart, ref vaData, bEndOfData);
                 return;
             }
         }
 
-        public void ReadingContentsTable(int ContextItem, int dwSize, short lpHandle)
+        public void ReadingContentsTable(int lFilesRead, int lFilesTotal, short nFilesPercentage)
         {
             if (this.m_ReadingContentsTableDelegate != null)
             {
-                this.m_ReadingContentsTableDelegate(ContextItem, dwSize, lpHandle);
+                this.m_ReadingContentsTableDelegate(lFilesRead, lFilesTotal, nFilesPercentage);
                 return;
             }
         }
 
-        public void WritingContentsTable(int ContextItem, int dwSize, short lpHandle)
+        public void WritingContentsTable(int lFilesWritten, int lFilesTotal, short nFilesPercentage)
         {
             if (this.m_WritingContentsTableDelegate != null)
             {
-                this.m_WritingContentsTableDelegate(ContextItem, dwSize, lpHandle);
+                this.m_WritingContentsTableDelegate(lFilesWritten, lFilesTotal, nFilesPercentage);
                 return;
             }
         }
 
         /// <summary>
-        /// The handler can supply a name for the requested disk through DiskName. With no handler,
-        /// DiskName and pContinue stay as the component passed them.
+        /// The handler can supply the path of the requested disk through sFilePath. With no handler,
+        /// sFilePath and bDiskProvided stay as the component passed them.
         /// </summary>
-        public void ProvideDisk(int DiskNumber, string VolFilename, ref string DiskName, ref bool pContinue)
+        public void ProvideDisk(int lDiskNumber, string sFileName, ref string sFilePath, ref bool bDiskProvided)
         {
             if (this.m_ProvideDiskDelegate != null)
             {
-                this.m_ProvideDiskDelegate(DiskNumber, VolFilename, ref DiskName, ref pContinue);
+                this.m_ProvideDiskDelegate(lDiskNumber, sFileName, ref sFilePath, ref bDiskProvided);
                 return;
             }
         }
@@ -265,11 +265,11 @@ namespace BrateRix
         /// Final summary of the operation, made up of counts and an error code. It is forwarded
         /// once per call, with no checks or changes.
         /// </summary>
-        public void OperationCompleted(int lpMax, int lpMin, int Lvl, int Dir, int Del, int Upd, int Add, int NoFilesCopied, int Rstred, int Scrmbl, int Tstd, short Repaired, bzError ErrCde)
+        public void OperationCompleted(int lTotalFiles, int lProcessedFiles, int lSkippedFiles, int lTotalBytesHigh, int lTotalBytesLow, int lProcessedBytesHigh, int lProcessedBytesLow, int lSkippedBytesHigh, int lSkippedBytesLow, int lOutputBytesHigh, int lOutputBytesLow, short nCompressionFactor, bzError beResult)
         {
             if (this.m_OperationCompletedDelegate != null)
             {
-                this.m_OperationCompletedDelegate(lpMax, lpMin, Lvl, Dir, Del, Upd, Add, NoFilesCopied, Rstred, Scrmbl, Tstd, Repaired, ErrCde);
+                this.m_OperationCompletedDelegate(lTotalFiles, lProcessedFiles, lSkippedFiles, lTotalBytesHigh, lTotalBytesLow, lProcessedBytesHigh, lProcessedBytesLow, lSkippedBytesHigh, lSkippedBytesLow, lOutputBytesHigh, lOutputBytesLow, nCompressionFactor, beResult);
                 return;
             }
         }
