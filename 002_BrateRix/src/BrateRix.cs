@@ -31,7 +31,7 @@ namespace BrateRix
     /// The filters' base interface. It declares no members: the filter settings are reached
     /// through IBrateRixFilters__0100.
     /// </summary>
-    [ComImport, Guid("D2D90E62-14FD-40B2-AA0C-5E637D7345F6"), TypeLibType((short)4160)]
+    [ComImport, Guid("D2D90E62-14FD-40B2-AA0C-5E637D7345F6"), TypeLibType(4160)]
     public interface IBrateRixFilters
     {
     }

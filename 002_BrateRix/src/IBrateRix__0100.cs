@@ -9,7 +9,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.Guid("DEED0C5F-B560-4E39-ADA6-BE0FAB1D26CE")]
-    [System.Runtime.InteropServices.TypeLibType(((short)(4176)))]
+    [System.Runtime.InteropServices.TypeLibType(4176)]
     public interface IBrateRix__0100 : IBrateRix {
         
         /// <summary>

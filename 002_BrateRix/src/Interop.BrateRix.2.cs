@@ -7,7 +7,7 @@ namespace BrateRix
     /// </summary>
     [global::System.Runtime.InteropServices.ComImport()]
     [global::System.Runtime.InteropServices.Guid("DEE0AC9E-9B5A-475E-8B4E-1D59A9F0AFCB")]
-    [global::System.Runtime.InteropServices.TypeLibType(((global::System.Int16)4176))]
+    [global::System.Runtime.InteropServices.TypeLibType(4176)]
     public interface IBrateRix__0102 : global::BrateRix.IBrateRix
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.Guid("DEE5E278-8237-45AE-B8AA-FCB562FFE43F")]
-    [System.Runtime.InteropServices.TypeLibType((short)4176)]
+    [System.Runtime.InteropServices.TypeLibType(4176)]
     public interface IBrateRix__0103 : IBrateRix {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispId(-552)]

@@ -10,7 +10,7 @@ namespace BrateRix
     /// reordered, inserted or removed. Each DispId must also keep its number, or late-bound calls
     /// reach the wrong member.
     /// </summary>
-    [ComImport, Guid("DEE7ACD1-8606-4F94-8AB6-3E5E73B1AEA8"), TypeLibType((short)4176)]
+    [ComImport, Guid("DEE7ACD1-8606-4F94-8AB6-3E5E73B1AEA8"), TypeLibType(4176)]
     public interface IBrateRix__0104 : IBrateRix
     {
         /// <summary>

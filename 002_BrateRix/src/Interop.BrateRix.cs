@@ -10,7 +10,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("ED241687-15FA-490D-A84C-7F3371F5C5B0")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4160)]
     public interface IBrateRixList {
         
         /// <summary>
@@ -37,7 +37,7 @@ namespace BrateRix {
     /// GUIDs, so the one a caller casts to must be one the component actually implements.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4176)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4176)]
     [System.Runtime.InteropServices.GuidAttribute("EBBDC3C5-8E63-4D59-9424-E0458C4DBC2E")]
     public interface IBrateRixList__0100 : IBrateRixList {
         
@@ -107,7 +107,7 @@ namespace BrateRix {
     /// interface GUID. Keep the member order identical to the other versions.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4176)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4176)]
     [System.Runtime.InteropServices.GuidAttribute("EC2E6C44-F443-4E98-9AF8-4766AD8FB87C")]
     public interface IBrateRixList__0101 : IBrateRixList {
         
@@ -165,7 +165,7 @@ namespace BrateRix {
     /// IBrateRixList GUID in only one character, so take care not to swap them when editing.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4176)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4176)]
     [System.Runtime.InteropServices.GuidAttribute("ED241687-15FA-490D-A84C-6F3371F5C5B0")]
     public interface IBrateRixList__0102 : IBrateRixList {
         
@@ -225,7 +225,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("DEE82818-2696-4C5B-9026-7FFDFC599F52")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4160)]
     public interface IBrateRix {
         
         /// <summary>
@@ -437,7 +437,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("54D772AA-93B6-42E4-8666-F4603B420483")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4160)]
     public interface IBrateRixItems : System.Collections.IEnumerable {
         
         /// <summary>
@@ -481,7 +481,7 @@ namespace BrateRix {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("F0537ADA-DFAC-4392-8710-6648A914943B")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4176)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4176)]
     public interface IBrateRixFilters__0100 : IBrateRixFilters {
         
         [System.Runtime.InteropServices.DispIdAttribute(1)]

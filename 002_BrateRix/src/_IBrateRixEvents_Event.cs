@@ -6,7 +6,7 @@ namespace BrateRix
     /// The component's events as .NET events. On a COM object the runtime hands each add and
     /// remove to _IBrateRixEvents_EventProvider; a managed class implements them itself.
     /// </summary>
-    [ComEventInterface(typeof(_IBrateRixEvents), typeof(_IBrateRixEvents_EventProvider)), ComVisible(false), TypeLibType((short)16)]
+    [ComEventInterface(typeof(_IBrateRixEvents), typeof(_IBrateRixEvents_EventProvider)), ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface _IBrateRixEvents_Event
     {
         event _IBrateRixEvents_ListingFileEventHandler ListingFile;
