@@ -10,10 +10,7 @@ namespace BrateRix
 	[Guid("584A8163-C786-4F46-803B-BCB6C016E199")]
 	public enum bzSkippingReason
 	{
-		/// <summary>
-		/// TypeLibVar 0x40 marks the member hidden in the type library.
-		/// </summary>
-		[TypeLibVar(0x40)]
+		[TypeLibVar(TypeLibVarFlags.FHidden)]
 		bsrNone = 0,
 		bsrOpenFile = 300,
 		bsrReadFile = 301,
@@ -33,9 +30,9 @@ namespace BrateRix
 		/// </summary>
 		bsrUserReplace,
 		bsrDiskNotProvided,
-		[TypeLibVar(0x40)]
+		[TypeLibVar(TypeLibVarFlags.FHidden)]
 		bsrMemFilesNotLicensed = 980,
-		[TypeLibVar(0x40)]
+		[TypeLibVar(TypeLibVarFlags.FHidden)]
 		bsrWinZipAESNotLicensed,
 		/// <summary>
 		/// Implicit values continue at 982 and 983.
