@@ -1286,8 +1286,7 @@ namespace AxBrateRix
             }
             // vaZipItems is passed by reference and filled in by the control. The returned bzError
             // gives the status; a failure does not cause an exception.
-            BrateRix.bzError _retval = this.ocx.GetZipContents(ref vaZipItems);
-            return _retval;
+            return this.ocx.GetZipContents(ref vaZipItems);
         }
 
         /// <summary>
@@ -1301,8 +1300,7 @@ namespace AxBrateRix
             }
             // Returns the control's result for the key as is. This wrapper keeps no licensing
             // state of its own.
-            bool _retval = this.ocx.License(sLicenseKey);
-            return _retval;
+            return this.ocx.License(sLicenseKey);
         }
 
         /// <summary>
@@ -1317,8 +1315,7 @@ namespace AxBrateRix
             }
             // lValue is read according to bvtType. A value that does not belong to that type's
             // enumeration is passed on unchecked.
-            string _retval = this.ocx.GetDescription(bvtType, lValue);
-            return _retval;
+            return this.ocx.GetDescription(bvtType, lValue);
         }
 
         /// <summary>
@@ -1345,8 +1342,7 @@ namespace AxBrateRix
             }
             // Failures come back as a bzError value, not as an exception. Callers must check the
             // result. The same applies to the other operation methods.
-            BrateRix.bzError _retval = this.ocx.Zip();
-            return _retval;
+            return this.ocx.Zip();
         }
 
         /// <summary>
@@ -1359,8 +1355,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Unzip", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.Unzip();
-            return _retval;
+            return this.ocx.Unzip();
         }
 
         /// <summary>
@@ -1373,8 +1368,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("List", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.List();
-            return _retval;
+            return this.ocx.List();
         }
 
         /// <summary>
@@ -1391,18 +1385,15 @@ namespace AxBrateRix
             // This overload leaves the optional argument out. It passes Missing.Value through
             // reflection because a typed call to the one-argument TestZip would need an explicit
             // value, while Missing lets the control apply its own default.
-            object[] paramArray = new object[] {
+            object[] _baseArguments = new object[] {
                     System.Reflection.Missing.Value};
-            object[] _baseArguments = paramArray;
-            System.Type _baseType = typeof(BrateRix.IBrateRix);
             // GetMethod by name alone throws AmbiguousMatchException if IBrateRix ever declares
             // more than one TestZip, so the interface must keep a single method of that name.
-            System.Reflection.MethodInfo _baseMethod = _baseType.GetMethod("TestZip");
+            System.Reflection.MethodInfo _baseMethod = typeof(BrateRix.IBrateRix).GetMethod("TestZip");
             // MethodInfo.Invoke wraps any exception from the control in a
             // TargetInvocationException. Callers of this overload therefore see a different
             // exception type than callers of the other methods.
-            BrateRix.bzError _retval = ((BrateRix.bzError)(_baseMethod.Invoke(this.ocx, _baseArguments)));
-            return _retval;
+            return ((BrateRix.bzError)(_baseMethod.Invoke(this.ocx, _baseArguments)));
         }
 
         /// <summary>
@@ -1418,8 +1409,7 @@ namespace AxBrateRix
             }
             // bCheckCompressedData is passed through as an object (a COM VARIANT), so the control
             // decides how a non-boolean value is treated.
-            BrateRix.bzError _retval = this.ocx.TestZip(bCheckCompressedData);
-            return _retval;
+            return this.ocx.TestZip(bCheckCompressedData);
         }
 
         /// <summary>
@@ -1433,8 +1423,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Delete", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.Delete();
-            return _retval;
+            return this.ocx.Delete();
         }
 
         /// <summary>
@@ -1448,8 +1437,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Move", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.Move();
-            return _retval;
+            return this.ocx.Move();
         }
 
         /// <summary>
@@ -1461,8 +1449,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("RepairZip", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.RepairZip();
-            return _retval;
+            return this.ocx.RepairZip();
         }
 
         /// <summary>
@@ -1476,8 +1463,7 @@ namespace AxBrateRix
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetZipComment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // sComment is overwritten by the control. Check the returned bzError before using it.
-            BrateRix.bzError _retval = this.ocx.GetZipComment(ref sComment);
-            return _retval;
+            return this.ocx.GetZipComment(ref sComment);
         }
 
         /// <summary>
@@ -1490,8 +1476,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetZipComment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.SetZipComment(sComment);
-            return _retval;
+            return this.ocx.SetZipComment(sComment);
         }
 
         /// <summary>
@@ -1505,8 +1490,7 @@ namespace AxBrateRix
             }
             // get_/set_ pairs stand for an indexed COM property, which C# cannot declare with
             // parameters, so they are exposed as two methods.
-            string _retval = this.ocx[bsmIndex];
-            return _retval;
+            return this.ocx[bsmIndex];
         }
 
         /// <summary>
@@ -1530,8 +1514,7 @@ namespace AxBrateRix
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Convert", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            BrateRix.bzError _retval = this.ocx.Convert(bctConversion);
-            return _retval;
+            return this.ocx.Convert(bctConversion);
         }
 
         /// <summary>
