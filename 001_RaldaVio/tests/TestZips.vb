@@ -37,6 +37,21 @@ Friend Module TestZips
     End Function
 
     ''' <summary>
+    ''' A zip of the files in Folder that the component encrypts with WinZip AES and Password. A
+    ''' wrong password passes AES's two-byte check once in 65536 tries; the system zip's one-byte
+    ''' check lets one in 256 through, and the entry then fails for its CRC instead.
+    ''' </summary>
+    Friend Function AesZip(ByVal ZipPath As String, ByVal Folder As String, ByVal Password As String) As String
+        Dim Component As New EvmeTro.BrateRix
+        Component.ZipFileName = ZipPath
+        Component.SourceFolder = Folder
+        Component.EncryptionMethod = EvmeTro.bzEncryptionMethod.bemWinZipAES
+        Component.Password = Password
+        Assert.Equal(EvmeTro.bzError.berrSuccess, Component.Zip())
+        Return ZipPath
+    End Function
+
+    ''' <summary>
     ''' Once a window titled Title shows, runs Answer on it and, if it is still open, closes it as
     ''' its close box does. The list returned then holds that window.
     ''' </summary>

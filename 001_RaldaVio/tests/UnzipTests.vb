@@ -63,7 +63,7 @@ Public Class UnzipTests
     Public Sub WrongPasswordIsAskedAgainUntilItFitsOrIsCancelled()
         Dim Source As String = NewFolder()
         File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
-        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "enc.zip"), Source, "-P right")
+        Dim ZipPath As String = AesZip(Path.Combine(NewFolder(), "enc.zip"), Source, "right")
         Dim Component As New EvmeTro.BrateRix
         Dim Answers As New Queue(Of String)({"still wrong", "right"})
         AddHandler Component.IncorrectPassword, Sub(Sender, e)
@@ -88,7 +88,7 @@ Public Class UnzipTests
     Public Sub PasswordDialogTakesTheTypedPasswordOnOkOnly()
         Dim Source As String = NewFolder()
         File.WriteAllText(Path.Combine(Source, "a.txt"), "alpha")
-        Dim ZipPath As String = SystemZip(Path.Combine(NewFolder(), "enc.zip"), Source, "-P right")
+        Dim ZipPath As String = AesZip(Path.Combine(NewFolder(), "enc.zip"), Source, "right")
         Using Form As New DllUnzipForm
             Form.Show()
             Form.ZipFileNameTextBox.Text = ZipPath
